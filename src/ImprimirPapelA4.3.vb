@@ -5,8 +5,6 @@ Imports System.Drawing.Drawing2D
 Partial Public Class ImprimirPapelA4
     Inherits System.Windows.Forms.Form
 
-    Dim FoglioW%, FoglioH%
-    Dim K!
     Dim TestoCom!
     Dim LinhaRifTopCom!
     Dim ColunaRifSxCom!

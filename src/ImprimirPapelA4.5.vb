@@ -8,7 +8,7 @@ Partial Public Class ImprimirPapelA4
     ''' <summary>
     ''' PosX and PosY shift the whole pattern, so the marks keep their spacing when the slip moves.
     ''' </summary>
-    Public Sub DisegnaRiferimentiCom(ByVal e As PrintPageEventArgs, ByVal PosX As Integer, ByVal PosY As Integer)
+    Public Sub DisegnaRiferimentiCom(ByVal e As Object, ByVal PosX As Integer, ByVal PosY As Integer)
 
         ' Top marks start at column 2, not 0. Each is pulled left by SpostaMarcaCom and uses the
         ' marcaRifAlto size rather than the left-edge size.

@@ -56,6 +56,10 @@ Partial Public Class ImprimirPapelA4
   Private FoglioW As Integer = 210 'in mm
   Private FoglioH As Integer = 297 'in mm
   Private K As Single = 1.4F
+  ''' <summary>
+  ''' Screen/print scale of the on-screen previews; printing draws with K = 1.
+  ''' </summary>
+  Private RapportoVideoStampa As Single = 1.4F
 
   'VARIABILI PER IL VOLANTE COMPLETO
   ''' <summary>

@@ -1,6 +1,6 @@
 Imports System.Runtime.Serialization
 
-Namespace Microsoft.Web.WebView2.Core
+Namespace Global.Microsoft.Web.WebView2.Core
     <Serializable>
     Friend Class EdgeNotFoundException
         Inherits Exception
