@@ -22,7 +22,6 @@ Namespace Microsoft.Web.WebView2.WinForms
         Private Capturing As Boolean
 
         Public Sub New()
-            DoubleBuffered = True
             BackColor = Color.White
         End Sub
 
