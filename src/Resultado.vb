@@ -108,7 +108,7 @@ Public Class Resultado
         Next img
     End Sub
     Private Sub ButtonFechar_Click(sender As Object, e As EventArgs) Handles ButtonFechar.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
     Private Sub ButtonConferirRisultato_Click(sender As Object, e As EventArgs) Handles ButtonConferirRisultato.Click
         If InElaborazione = False Then
