@@ -119,6 +119,9 @@ Partial Public Class ImprimirPapelA4
             PrintDocumentTestA4.PrinterSettings = PrintDialogA4.PrinterSettings
             ' ======= Visualizza l'anteprima ===========
             If MenuP_Imprimir_Visualizar.Checked = True Then
+                ' Back to the default controller: under Mono the dialog's one would send the
+                ' preview's pages to the printer.
+                PrintDocumentTestA4.PrintController = Nothing
                 PrintPreviewDialogA4.Document = PrintDocumentTestA4
                 PrintPreviewDialogA4.ShowDialog()
             Else ' ======= Stampa l'anteprima ===========
@@ -225,6 +228,7 @@ Partial Public Class ImprimirPapelA4
 
                 ' ======= Visualizza l'anteprima ===========
                 If MenuP_Imprimir_Visualizar.Checked = True Then
+                    PrintDocumentSistemaA4.PrintController = Nothing
                     PrintPreviewDialogA4.Document = PrintDocumentSistemaA4
                     PrintPreviewDialogA4.ShowDialog()
                 Else
