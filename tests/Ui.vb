@@ -8,6 +8,10 @@ Imports System.Threading
 Friend Module Ui
     Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
     Private ReadOnly Worker As Thread = StartWorker()
+    ''' <summary>
+    ''' The first failure in a dialog's responder, thrown again when the test's body ends.
+    ''' </summary>
+    Private Failure As Exception
 
     Private Function StartWorker() As Thread
         Dim t As New Thread(Sub()
@@ -27,7 +31,9 @@ Friend Module Ui
         Dim done As New ManualResetEventSlim
         Work.Add(Sub()
                      Try
+                         Failure = Nothing
                          body()
+                         If Failure IsNot Nothing Then Throw Failure
                      Catch ex As Exception
                          failure = ex
                      Finally
@@ -37,7 +43,7 @@ Friend Module Ui
                          done.Set()
                      End Try
                  End Sub)
-        done.Wait()
+        If Not done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The UI thread is stuck. " & If(Failure Is Nothing, "", Failure.ToString()))
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -67,14 +73,30 @@ Friend Module Ui
         Public ReadOnly Messages As New List(Of String)
         Private ReadOnly Timer As New Windows.Forms.Timer With {.Interval = 100}
 
+        Private ReadOnly InHand As New HashSet(Of Form)
+
+        ''' <summary>
+        ''' The responder runs after the tick, so that the dialogs it opens in turn get answered
+        ''' too (Mono fires no tick while one is running).
+        ''' </summary>
         Sub New(responder As Func(Of Form, DialogResult))
             AddHandler Timer.Tick, Sub()
-                                       For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList()
-                                           Dim text = MessageText(f)
-                                           Dim result = responder(f)
-                                           If result = DialogResult.None Then Continue For
-                                           If text IsNot Nothing Then Messages.Add(text)
-                                           f.DialogResult = result
+                                       For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not InHand.Contains(x)).ToList()
+                                           InHand.Add(f)
+                                           f.BeginInvoke(Sub()
+                                                             Try
+                                                                 Dim text = MessageText(f)
+                                                                 Dim result = responder(f)
+                                                                 If result <> DialogResult.None Then
+                                                                     If text IsNot Nothing Then Messages.Add(text)
+                                                                     f.DialogResult = result
+                                                                 End If
+                                                             Catch ex As Exception
+                                                                 Failure = If(Failure, ex)
+                                                                 f.DialogResult = DialogResult.Abort
+                                                             End Try
+                                                             InHand.Remove(f)
+                                                         End Sub)
                                        Next
                                    End Sub
             Timer.Start()
@@ -82,6 +104,7 @@ Friend Module Ui
 
         Public Sub Dispose() Implements IDisposable.Dispose
             Timer.Dispose()
+            If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
         End Sub
     End Class
 
