@@ -13,7 +13,7 @@ Public Class ImportarTests
     ''' <summary>
     ''' ImportarTxt as a person uses it: the file chosen in its open dialog, a delimiter, Importar.
     ''' </summary>
-    Private Shared Sub Import(imp As ImportarTxt, path As String, answers As Answers, Optional header As Boolean = False)
+    Private Shared Sub Import(imp As ImportarTxt, path As String, Optional header As Boolean = False)
         ' What ButtonAbrir does once its open dialog returns the file.
         imp.TextBoxPath.Text = path
         imp.Carica10records(path)
@@ -41,8 +41,8 @@ Public Class ImportarTests
                                                      End If
                                                      If imp Is Nothing Then
                                                          imp = CType(f, ImportarTxt)
-                                                         Import(imp, path, Nothing)
-                                                         Assert.True(imp.ButtonOk.Enabled, imp.PanelPre.Controls(0).Text & "|" & imp.TextBoxPath.Text & "|" & UsuarioAtivo)
+                                                         Import(imp, path)
+                                                         Assert.True(imp.ButtonOk.Enabled)
                                                          Return imp.ButtonOk.DialogResult
                                                      End If
                                                      Return DialogResult.None
@@ -60,6 +60,46 @@ Public Class ImportarTests
                        Assert.Equal("0", main.LabelDezenasFixas.Text)
                        Assert.All(main.PanelDezenas.Controls.Cast(Of Label), Sub(l) Assert.Equal(Color.Tomato, l.BackColor))
                    End Using
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Imports one file in a new ImportarTxt and gives back its report.
+    ''' </summary>
+    Private Shared Function ImportReport(path As String, Optional header As Boolean = False) As String
+        Dim imp As New ImportarTxt
+        imp.Show()
+        Import(imp, path, header)
+        Return imp.PanelPre.Controls("Tb1").Text
+    End Function
+
+    <Fact>
+    Sub BadLinesAreReportedAndLeftOut()
+        Ui.Run(Sub()
+                   Ui.FreshRegistry()
+                   Dim duplicate = "01;01" & BetLine(1).Substring(5)
+                   Dim report = ImportReport(WriteBets(BetLine(1), duplicate, "101" & BetLine(1).Substring(2)))
+                   Assert.Equal(1, ListaColonne.Count)
+                   Assert.Contains("Linha 2 - Número duplicado: 01", report)
+                   Assert.Contains("Linha 3 - Valor não reconhecido: 101", report)
+
+                   report = ImportReport(WriteBets("xx" & BetLine(1).Substring(2), BetLine(1).Substring(3), "00" & BetLine(1).Substring(2)))
+                   Assert.Contains("Linha 1 - Valor não reconhecido: xx", report)
+                   Assert.Contains("Linha 2 - 49 números no total.", report)
+                   Assert.Equal(1, ListaColonne.Count)
+                   Assert.Equal(100, ListaColonne(0).Colonna(0))
+                   Assert.Contains("Combinações não reconhecidas: 2", report)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub AHeaderLineIsSkippedAndConsecutiveDelimitersCountAsOne()
+        Ui.Run(Sub()
+                   Ui.FreshRegistry()
+                   Dim header = String.Join(";", Enumerable.Range(1, 50).Select(Function(i) "n" & i))
+                   ImportReport(WriteBets(header, BetLine(1).Replace(";", ";;"), BetLine(2)), header:=True)
+                   Assert.Equal(2, ListaColonne.Count)
+                   Assert.Equal(Enumerable.Range(0, 50).Select(Function(i) CByte(i * 2 + 1)), ListaColonne(0).Colonna)
                End Sub)
     End Sub
 End Class
