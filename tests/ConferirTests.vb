@@ -40,7 +40,7 @@ Public Class ConferirTests
                                                                           Return DialogResult.None
                                                                       End Function)
                        Dim main As New Inicio
-                       main.Show()
+                       Ui.ShowMain(main)
                        main.MenuP_Conferir.PerformClick()
                    End Using
                    Assert.Equal({"1:1"}, rows)

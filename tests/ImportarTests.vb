@@ -33,12 +33,9 @@ Public Class ImportarTests
                    Dim path = WriteBets(BetLine(1), BetLine(1), BetLine(2), BetLine(3), BetLine(4))
                    Using server As New StandIn()
                        Dim main As New Inicio
-                       Dim imp As ImportarTxt = Nothing, asked As Boolean
+                       Dim imp As ImportarTxt = Nothing
                        Using answers = Ui.Answer(Function(f)
-                                                     If TypeOf f Is Ativar Then
-                                                         asked = True
-                                                         Return DialogResult.Cancel
-                                                     End If
+                                                     If TypeOf f Is Ativar Then Return DialogResult.Cancel
                                                      If imp Is Nothing Then
                                                          imp = CType(f, ImportarTxt)
                                                          Import(imp, path)
@@ -47,8 +44,7 @@ Public Class ImportarTests
                                                      End If
                                                      Return DialogResult.None
                                                  End Function)
-                           main.Show()
-                           Assert.True(Ui.WaitFor(Function() asked))
+                           Ui.ShowMain(main)
                            main.MenuP_Abrir.PerformClick()
                        End Using
                        Assert.Equal(3, ListaColonne.Count)

@@ -12,7 +12,7 @@ Public Class OutrosTests
                                                      Return DialogResult.OK
                                                  End Function)
                            Dim main As New Inicio
-                           main.Show()
+                           Ui.ShowMain(main)
                            ApostasCarregadas = 3
                            Ui.Invoke(main, "BMudarCustoAposta_Click")
                            Assert.Equal(Format(4, "0.00"), main.TextBoxCustoApostaSimples.Text)

@@ -116,6 +116,15 @@ Friend Module Ui
         Return If(field Is Nothing, Nothing, CStr(field.GetValue(f)))
     End Function
 
+    ''' <summary>
+    ''' Shows the main window and waits until its start-up activation dialog has come and gone, as
+    ''' a person deals with it before using the menus.
+    ''' </summary>
+    Sub ShowMain(main As Inicio)
+        main.Show()
+        Assert.True(WaitFor(Function() Not main.TimerAtivar.Enabled AndAlso Not Application.OpenForms.OfType(Of Ativar).Any(Function(a) a.Visible)))
+    End Sub
+
     Function PrivateField(target As Object, name As String) As Object
         Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function
