@@ -1,9 +1,5 @@
 Public Class ConferirTests
 
-    Private Shared Function Bet(numbers As IEnumerable(Of Integer)) As TipoColonna
-        Return AddColonnaExeclListString(numbers.Select(Function(n) CStr(n)).ToArray())
-    End Function
-
     ''' <summary>
     ''' The rows of the result grid: the bet's number and the column of its mark, red for a mirror.
     ''' </summary>
@@ -25,7 +21,7 @@ Public Class ConferirTests
     Sub ConferirScoresTheBetsAndFecharGivesBackTheMainWindow()
         Ui.Run(Sub()
                    Ui.FreshRegistry()
-                   ListaColonne.Add(Bet(Enumerable.Range(1, 50)))
+                   ListaColonne.Add(Ui.Bet(Enumerable.Range(1, 50)))
                    Dim rows As List(Of String) = Nothing, best As String = Nothing
                    Using server As New StandIn(), answers = Ui.Answer(Function(f)
                                                                           If Not TypeOf f Is Resultado Then Return DialogResult.Cancel
@@ -56,9 +52,9 @@ Public Class ConferirTests
                    For n = 1 To 20
                        Risultato(n - 1) = n
                    Next
-                   ListaColonne.Add(Bet(Enumerable.Range(1, 50)))                                 ' 20 hits, mirror 0
-                   ListaColonne.Add(Bet(Enumerable.Range(51, 50)))                                ' 0 hits, mirror 20
-                   ListaColonne.Add(Bet(Enumerable.Range(1, 4).Concat(Enumerable.Range(21, 46)))) ' 4 hits, mirror 16
+                   ListaColonne.Add(Ui.Bet(Enumerable.Range(1, 50)))                                 ' 20 hits, mirror 0
+                   ListaColonne.Add(Ui.Bet(Enumerable.Range(51, 50)))                                ' 0 hits, mirror 20
+                   ListaColonne.Add(Ui.Bet(Enumerable.Range(1, 4).Concat(Enumerable.Range(21, 46)))) ' 4 hits, mirror 16
                    Dim res As New Resultado
                    res.Show()
                    Ui.Invoke(res, "ButtonConferirRisultato_Click")

@@ -1,7 +1,7 @@
 Public Class ImportarTests
 
-    Private Shared Function BetLine(first As Integer, Optional delimiter As String = ";") As String
-        Return String.Join(delimiter, Enumerable.Range(0, 50).Select(Function(i) Format((first + i * 2 - 1) Mod 100 + 1, "00")))
+    Private Shared Function BetLine(first As Integer) As String
+        Return String.Join(";", Enumerable.Range(0, 50).Select(Function(i) Format((first + i * 2 - 1) Mod 100 + 1, "00")))
     End Function
 
     Private Shared Function WriteBets(ParamArray lines As String()) As String

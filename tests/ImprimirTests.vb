@@ -2,9 +2,12 @@ Imports System.Drawing.Printing
 
 Public Class ImprimirTests
 
-    Private Shared Function Bet(numbers As IEnumerable(Of Integer)) As TipoColonna
-        Return AddColonnaExeclListString(numbers.Select(Function(n) CStr(n)).ToArray())
-    End Function
+    ''' <summary>
+    ''' Three bets: the numbers 1-50, 51-100 and 26-75.
+    ''' </summary>
+    Private Shared Sub LoadThreeBets()
+        ListaColonne.AddRange({Ui.Bet(Enumerable.Range(1, 50)), Ui.Bet(Enumerable.Range(51, 50)), Ui.Bet(Enumerable.Range(26, 50))})
+    End Sub
 
     ''' <summary>
     ''' One page drawn by a PrintPage handler onto a white bitmap, as the printer would get it.
@@ -38,13 +41,13 @@ Public Class ImprimirTests
     Sub VolantesPrintsEachBetOnItsSlipWithTeimosinhaAndMirror()
         Ui.Run(Sub()
                    Ui.FreshRegistry()
-                   ListaColonne.AddRange({Bet(Enumerable.Range(1, 50)), Bet(Enumerable.Range(51, 50)), Bet(Enumerable.Range(26, 50))})
+                   LoadThreeBets()
                    Dim vol As New ImprimirVolantes
                    vol.Show()
                    vol.CBattivaTeimosinhaOld.Checked = True
                    vol.RB4ConcursosOld.Checked = True
                    vol.CbAtivarApostaEspelho.Checked = True
-                   vol.GetType().GetField("NumVol", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(vol, 1)
+                   Ui.SetPrivateField(vol, "NumVol", 1)
                    Dim pages = Enumerable.Range(0, 3).Select(Function(i) New Page(vol, "PrintDocumentSistema_PrintPage", 320, 551)).ToList()
                    Assert.Equal({True, True, False}, pages.Select(Function(p) p.HasMorePages))
                    For i = 0 To 2
@@ -65,10 +68,10 @@ Public Class ImprimirTests
     Sub VolantesPrintsOnlyThePageRangeChosen()
         Ui.Run(Sub()
                    Ui.FreshRegistry()
-                   ListaColonne.AddRange({Bet(Enumerable.Range(1, 50)), Bet(Enumerable.Range(51, 50)), Bet(Enumerable.Range(26, 50))})
+                   LoadThreeBets()
                    Dim vol As New ImprimirVolantes
                    vol.Show()
-                   vol.GetType().GetField("NumVol", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(vol, 1)
+                   Ui.SetPrivateField(vol, "NumVol", 1)
                    Dim range As New PrinterSettings With {.PrintRange = PrintRange.SomePages, .FromPage = 1, .ToPage = 2}
                    Assert.True(New Page(vol, "PrintDocumentSistema_PrintPage", 320, 551, range).HasMorePages)
                    Assert.False(New Page(vol, "PrintDocumentSistema_PrintPage", 320, 551, range).HasMorePages)
@@ -112,7 +115,7 @@ Public Class ImprimirTests
     Sub PapelA4ShowsBothLayoutsAndPrintsTheSlipsPerSheetChosen()
         Ui.Run(Sub()
                    Ui.FreshRegistry()
-                   ListaColonne.AddRange({Bet(Enumerable.Range(1, 50)), Bet(Enumerable.Range(51, 50)), Bet(Enumerable.Range(26, 50))})
+                   LoadThreeBets()
                    Dim a4 As New ImprimirPapelA4
                    a4.Show()
                    For Each paint In {"PbVolanteComumA4_Paint", "PbVolantePascoa_Paint"}
@@ -124,7 +127,7 @@ Public Class ImprimirTests
                    Next
 
                    a4.RbVolantesFolhaA4_2.Checked = True
-                   a4.GetType().GetField("NumeroPaginaCom", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(a4, 1)
+                   Ui.SetPrivateField(a4, "NumeroPaginaCom", 1)
                    Dim first As New Page(a4, "PrintDocumentSistemaA4_PrintPage", 826, 1169)
                    Dim second As New Page(a4, "PrintDocumentSistemaA4_PrintPage", 826, 1169)
                    Assert.True(first.HasMorePages)

@@ -129,6 +129,14 @@ Friend Module Ui
         Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function
 
+    Sub SetPrivateField(target As Object, name As String, value As Object)
+        target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(target, value)
+    End Sub
+
+    Function Bet(numbers As IEnumerable(Of Integer)) As TipoColonna
+        Return AddColonnaExeclListString(numbers.Select(Function(n) CStr(n)).ToArray())
+    End Function
+
     Sub Invoke(target As Object, handler As String, Optional e As EventArgs = Nothing)
         target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, {target, If(e, EventArgs.Empty)})
     End Sub

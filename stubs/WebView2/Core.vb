@@ -101,7 +101,7 @@ Namespace Microsoft.Web.WebView2.Core
                 End Using
                 Dim page = core.Json.Deserialize(Of List(Of Dictionary(Of String, Object)))(list).First(Function(t) CStr(t("type")) = "page")
                 Await core.Socket.ConnectAsync(New Uri(CStr(page("webSocketDebuggerUrl"))), CancellationToken.None)
-                Dim receiving = Task.Run(AddressOf core.ReceiveLoop)
+                Task.Run(AddressOf core.ReceiveLoop)
                 Await core.SendAsync("Page.enable", Nothing)
                 Return core
             Catch
