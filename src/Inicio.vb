@@ -87,7 +87,7 @@ Public Class Inicio
                     IO.Directory.CreateDirectory(PercorsoPlotomania)
                 End If
                 Dim PercorsoPlotomaniaFlie As String = PercorsoPlotomania & "\" & NomeFileRemoto
-                Dim U As Uri = New Uri("https://www.telmetec.example/Loterias/lotomania/SetupW10/msi/" & NomeFileRemoto)
+                Dim U As Uri = New Uri(My.Settings.PastaSetupMsi & NomeFileRemoto)
                 My.Computer.Network.DownloadFile(U, PercorsoPlotomaniaFlie, credential, True, 10000, True)
                 If System.IO.File.Exists(PercorsoPlotomaniaFlie) Then
 

@@ -73,4 +73,19 @@ Public Class InicioTests
                    End Using
                End Sub)
     End Sub
+
+    <Fact>
+    Sub NovaAtualizacaoDownloadsTheInstallerFromTheService()
+        Ui.Run(Sub()
+                   Ui.FreshRegistry()
+                   Dim installer = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Telmetec", "Plotomania", "SetupPlotomania1010.msi")
+                   IO.File.Delete(installer)
+                   Using server As New StandIn("--versao", "1010"), answers = Ui.Answer(Function(f) If(TypeOf f Is Ativar, DialogResult.Cancel, DialogResult.OK))
+                       Dim main As New Inicio
+                       Ui.ShowMain(main)
+                       main.NuovaVersione_Click(Nothing, EventArgs.Empty)
+                       Assert.True(IO.File.Exists(installer), String.Join(" | ", answers.Messages))
+                   End Using
+               End Sub)
+    End Sub
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The WsAppP stand-in server, started on a free localhost port for one test, with the program's
-''' client pointed at it.
+''' client and the update's folder pointed at it.
 ''' </summary>
 Friend Class StandIn
     Implements IDisposable
@@ -13,6 +13,7 @@ Friend Class StandIn
         Server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & String.Join(" ", args)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Url = Server.StandardOutput.ReadLine()
         WsAppP.Url = Url
+        Global.P.Lotomania.My.MySettings.Default("PastaSetupMsi") = Url.Replace("WsAppP.asmx", "msi/")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -4,17 +4,36 @@ Namespace My
 
     ''' <summary>
     ''' My.Computer with a keyboard whose CapsLock reads the key's real state: Mono's Visual Basic
-    ''' run-time answers it with a constant False.
+    ''' run-time answers it with a constant False. And a network whose DownloadFile shows no
+    ''' progress dialog: Mono's run-time throws NullReferenceException building that dialog.
     ''' </summary>
     Partial Friend Class MyComputer
 
         Private ReadOnly LockKeyboard As New MyKeyboard
+        Private ReadOnly PlainNetwork As New MyNetwork
 
         Public Shadows ReadOnly Property Keyboard As MyKeyboard
             Get
                 Return LockKeyboard
             End Get
         End Property
+
+        Public Shadows ReadOnly Property Network As MyNetwork
+            Get
+                Return PlainNetwork
+            End Get
+        End Property
+    End Class
+
+    Friend Class MyNetwork
+        Inherits Global.Microsoft.VisualBasic.Devices.Network
+
+        ''' <summary>
+        ''' The run-time's own download, always without its progress dialog (showUI is not used).
+        ''' </summary>
+        Public Shadows Sub DownloadFile(address As Uri, destinationFileName As String, networkCredentials As Net.ICredentials, showUI As Boolean, connectionTimeout As Integer, overwrite As Boolean)
+            MyBase.DownloadFile(address, destinationFileName, networkCredentials, False, connectionTimeout, overwrite)
+        End Sub
     End Class
 
     Friend Class MyKeyboard

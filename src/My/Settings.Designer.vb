@@ -83,6 +83,15 @@ Namespace My
                 Return CType(Me("P_Lotomania_com_telmetec_WsAppP_WsAppP"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.telmetec.example/Loterias/lotomania/SetupW10/msi/")>  _
+        Public ReadOnly Property PastaSetupMsi() As String
+            Get
+                Return CType(Me("PastaSetupMsi"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

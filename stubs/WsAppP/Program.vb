@@ -6,6 +6,8 @@
 '   LeggeVersionePlotomania         the version given with --versao N, else "vazio".
 '   TagCarringoLotomaniaComUser2019 the tag set in TagCarrinhoLotomania2019.txt beside it; a
 '                                   relative Navigate is the stand-in lottery page beside it.
+' A plain GET gets the file of that name from the msi folder beside it (the update's installer;
+' SetupPlotomania1010.msi there is a blank placeholder), else 404.
 Imports System.Net
 
 Module Program
@@ -29,7 +31,7 @@ Module Program
         While True
             Dim context = listener.GetContext()
             Try
-                Answer(context)
+                If context.Request.HttpMethod = "GET" Then SendFile(context) Else Answer(context)
             Catch ex As Exception
                 Console.Error.WriteLine(ex.Message)
             End Try
@@ -70,6 +72,19 @@ Module Program
         context.Response.ContentType = "text/xml; charset=utf-8"
         context.Response.ContentLength64 = bytes.Length
         context.Response.OutputStream.Write(bytes, 0, bytes.Length)
+        context.Response.Close()
+    End Sub
+
+    Sub SendFile(context As HttpListenerContext)
+        Dim file = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "msi", IO.Path.GetFileName(context.Request.Url.LocalPath))
+        If IO.File.Exists(file) Then
+            Dim bytes = IO.File.ReadAllBytes(file)
+            context.Response.ContentType = "application/octet-stream"
+            context.Response.ContentLength64 = bytes.Length
+            context.Response.OutputStream.Write(bytes, 0, bytes.Length)
+        Else
+            context.Response.StatusCode = 404
+        End If
         context.Response.Close()
     End Sub
 
