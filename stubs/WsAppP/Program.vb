@@ -67,24 +67,24 @@ Module Program
         End If
         Dim envelope As New XDocument(New XDeclaration("1.0", "utf-8", Nothing),
             New XElement(Soap + "Envelope", New XAttribute(XNamespace.Xmlns + "soap", Soap), New XElement(Soap + "Body", body)))
-        Dim bytes = Text.Encoding.UTF8.GetBytes(envelope.Declaration.ToString() & envelope.ToString(SaveOptions.DisableFormatting))
-        context.Response.StatusCode = status
-        context.Response.ContentType = "text/xml; charset=utf-8"
-        context.Response.ContentLength64 = bytes.Length
-        context.Response.OutputStream.Write(bytes, 0, bytes.Length)
-        context.Response.Close()
+        Reply(context, status, "text/xml; charset=utf-8",
+              Text.Encoding.UTF8.GetBytes(envelope.Declaration.ToString() & envelope.ToString(SaveOptions.DisableFormatting)))
     End Sub
 
     Sub SendFile(context As HttpListenerContext)
         Dim file = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "msi", IO.Path.GetFileName(context.Request.Url.LocalPath))
         If IO.File.Exists(file) Then
-            Dim bytes = IO.File.ReadAllBytes(file)
-            context.Response.ContentType = "application/octet-stream"
-            context.Response.ContentLength64 = bytes.Length
-            context.Response.OutputStream.Write(bytes, 0, bytes.Length)
+            Reply(context, 200, "application/octet-stream", IO.File.ReadAllBytes(file))
         Else
-            context.Response.StatusCode = 404
+            Reply(context, 404, "text/plain", {})
         End If
+    End Sub
+
+    Sub Reply(context As HttpListenerContext, status As Integer, contentType As String, bytes As Byte())
+        context.Response.StatusCode = status
+        context.Response.ContentType = contentType
+        context.Response.ContentLength64 = bytes.Length
+        context.Response.OutputStream.Write(bytes, 0, bytes.Length)
         context.Response.Close()
     End Sub
 
