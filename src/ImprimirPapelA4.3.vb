@@ -171,7 +171,12 @@ Partial Public Class ImprimirPapelA4
             ' The slip background image is always drawn in the preview, but on other targets only
             ' when CbVediVolante is checked. It is drawn before the marks and text so they stay on
             ' top of it.
-            If e.GetType.FullName = "System.Windows.Forms.PaintEventArgs" Or CbVediVolante.Checked Then e.Graphics.DrawImage(My.Resources.VolanteLotomaniaA4Com, rigRiq)
+            ' Each read of the resource gives a new bitmap, which is disposed once drawn.
+            If e.GetType.FullName = "System.Windows.Forms.PaintEventArgs" Or CbVediVolante.Checked Then
+                Using Img As Bitmap = My.Resources.VolanteLotomaniaA4Com
+                    e.Graphics.DrawImage(Img, rigRiq)
+                End Using
+            End If
 
             DisegnaRiferimentiCom(e, xX, yY)
 

@@ -184,7 +184,9 @@ Partial Public Class ImprimirPapelA4
             If CbVediVolante.Checked Then
                 ' The slip image is drawn first so that marks, border and references land on top
                 ' of it. It goes onto paper only when CbVediVolante is checked.
-                e.Graphics.DrawImage(My.Resources.VolanteLotomaniaA4Com, RectVol)
+                Using Img As Bitmap = My.Resources.VolanteLotomaniaA4Com
+                    e.Graphics.DrawImage(Img, RectVol)
+                End Using
             End If
             Dim PosBloccoRif As Boolean = DisegnaSistemaCom(e, px, py, CV)
             e.Graphics.DrawRectangle(ColoreBordoRiquadroCom, RectVol)
@@ -203,11 +205,11 @@ Partial Public Class ImprimirPapelA4
             End If
             IncApostaCom += 1
         Next i
-        ' Printing stops when every bet is printed. It also stops when a page range is set and the
-        ' counter equals ToPage. The counter is incremented only below, so here it still refers to
-        ' the page just drawn. With an empty ListaColonne the loop exits at once, 0 >= 0 holds,
-        ' and printing ends after one empty page.
-        If IncApostaCom >= ListaColonne.Count Or (e.PageSettings.PrinterSettings.PrintRange = PrintRange.SomePages And e.PageSettings.PrinterSettings.ToPage = NumeroPaginaCom) Then
+        ' Printing stops when every bet is printed, or when no slip fits on a page. It also stops
+        ' when a page range is set and the counter equals ToPage. The counter is incremented only
+        ' below, so here it still refers to the page just drawn. With an empty ListaColonne the
+        ' loop exits at once, 0 >= 0 holds, and printing ends after one empty page.
+        If IncApostaCom >= ListaColonne.Count Or NumVolantiInFoglioCom = 0 Or (e.PageSettings.PrinterSettings.PrintRange = PrintRange.SomePages And e.PageSettings.PrinterSettings.ToPage = NumeroPaginaCom) Then
             e.HasMorePages = False
         Else
             e.HasMorePages = True
@@ -353,7 +355,9 @@ Partial Public Class ImprimirPapelA4
             ' In the preview the slip image is always shown; on paper it appears only when
             ' CbVediVolante is checked.
             If e.GetType.FullName = "System.Windows.Forms.PaintEventArgs" Or CbVediVolante.Checked Then
-                e.Graphics.DrawImage(My.Resources.VolanteLotomaniaA4Pascoa, RectVol)
+                Using Img As Bitmap = My.Resources.VolanteLotomaniaA4Pascoa
+                    e.Graphics.DrawImage(Img, RectVol)
+                End Using
             End If
             '-----------------------------------------------------------------------------------
             DisegnaRiferimentiPascoa(e, px, py)

@@ -162,7 +162,7 @@ Partial Public Class ImprimirPapelA4
 #Region "NumVolPascoa"
     ''' <summary>
     ''' This returns 1 to 4 from the checked radio button. It returns 0 when none is checked, and
-    ''' then the page loop draws no slip.
+    ''' then the page loop draws no slip and printing ends after that page.
     ''' </summary>
     Public Function NumVolPascoa() As Byte
         Dim V As Byte = 0
@@ -215,7 +215,11 @@ Partial Public Class ImprimirPapelA4
 
             ' The slip image is drawn first so that the black marks and the border end up on top
             ' of it.
-            If CbVediVolante.Checked Then e.Graphics.DrawImage(My.Resources.VolanteLotomaniaA4Pascoa, R1)
+            If CbVediVolante.Checked Then
+                Using Img As Bitmap = My.Resources.VolanteLotomaniaA4Pascoa
+                    e.Graphics.DrawImage(Img, R1)
+                End Using
+            End If
 
             Dim Uscita As Boolean = DisegnaSistemaPascoa(e, p10, p2, ColAposta)
             e.Graphics.DrawRectangle(ColoreBordoRiquadroPascoa, R1)
@@ -234,9 +238,9 @@ Partial Public Class ImprimirPapelA4
             IncApostaPascoa += 1
         Next
 
-        ' Printing stops when all bets are used. It also stops when a page range was chosen and
-        ' the counter, not yet incremented, equals ToPage.
-        If IncApostaPascoa >= ListaColonne.Count Or (e.PageSettings.PrinterSettings.PrintRange = Printing.PrintRange.SomePages _
+        ' Printing stops when all bets are used, or when no slip fits on a page. It also stops
+        ' when a page range was chosen and the counter, not yet incremented, equals ToPage.
+        If IncApostaPascoa >= ListaColonne.Count Or VoltSuPagina = 0 Or (e.PageSettings.PrinterSettings.PrintRange = Printing.PrintRange.SomePages _
         And e.PageSettings.PrinterSettings.ToPage = NumeroPaginaPascoa) Then
             e.HasMorePages = False
         Else

@@ -60,10 +60,11 @@ Public Class ImprimirVolantes
     ''' Catch.
     ''' </summary>
     Public Sub LeggeRegistro()
+        Dim K As RegistryKey = Nothing
         Try
             'legge nel registro
             Dim subKey As String = "Software\P.Lotomania"
-            Dim K As RegistryKey = Registry.CurrentUser.CreateSubKey(subKey)
+            K = Registry.CurrentUser.CreateSubKey(subKey)
             NUDprimaColonnaOld.Value = CDec(K.GetValue("NUD1old", 32.0))
             NUDprimaRigaOld.Value = CDec(K.GetValue("NUD2old", 112.4))
             NUDtraRigheOld.Value = CDec(K.GetValue("NUD3old", 18.6))
@@ -95,6 +96,7 @@ Public Class ImprimirVolantes
             NUDlinhaNomeArquivoPascoa.Value = 640
 
             AssegnaCheckedMarcas("8x5")
+            If K IsNot Nothing Then K.Close()
         End Try
     End Sub
     ''' <summary>
@@ -181,6 +183,12 @@ Public Class ImprimirVolantes
             PrintDocumentSistemaOld(e)
         ElseIf CbImprimirVolantePascoa.Checked = True Then
             PrintDocumentSistemaPascoa(e)
+        End If
+        ' After the last page the counters go back to the first chosen slip, so that the preview's
+        ' print button runs the same job again.
+        If Not e.HasMorePages Then
+            NumVol = If(e.PageSettings.PrinterSettings.PrintRange = Drawing.Printing.PrintRange.SomePages, e.PageSettings.PrinterSettings.FromPage, 1)
+            Inc = NumVol - 1
         End If
     End Sub
     Private Sub PrintDocumentTest_PrintPage(sender As Object, e As Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentTest.PrintPage
