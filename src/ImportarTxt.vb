@@ -15,12 +15,12 @@ Public Class ImportarTxt
     Dim InCaricamento As Boolean = False
     Dim TerminaCaricamento As Boolean = False
     ''' <summary>
-    ''' The first close attempt during an import is refused with a beep. Because the flag is
-    ''' cleared, the next attempt closes the form.
+    ''' A close attempt during an import is refused with a beep and stops the import, as Encerrar
+    ''' does, so the next attempt closes the form.
     ''' </summary>
     Private Sub ImportarTxt_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If InCaricamento Then
-            InCaricamento = False
+            TerminaCaricamento = True
             e.Cancel = True
             Beep()
         End If
@@ -60,8 +60,12 @@ Public Class ImportarTxt
     End Sub
     Private Sub CbCabecalho_CheckedChanged(sender As Object, e As EventArgs) Handles CbCabecalho.CheckedChanged
         ' The file is read again because the header option changes which 8 lines are shown.
-        Carica10records(TextBoxPath.Text)
-        AssegnaListView()
+        Try
+            Carica10records(TextBoxPath.Text)
+            AssegnaListView()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Public Sub Carica10records(Path As String)
         Dim SR As New StreamReader(Path)
@@ -156,10 +160,10 @@ Public Class ImportarTxt
                     PanelPre.Controls.Add(Colonna)
                 Next
             End If
-            For K = 0 To Valori.Length - 1
+            For K = 0 To Math.Min(Valori.Length, Len) - 1
                 Dim LbTmp As New Label
                 ' Labels are found by the names "LP0", "LP1", and so on, given when the columns
-                ' were built.
+                ' were built from the first line, so a longer line shows only that many fields.
                 Dim LbCorrente As Label = PanelPre.Controls("LP" + Format(K, ""))
                 LbCorrente.Text &= Valori(K) + vbNewLine
             Next
@@ -368,7 +372,7 @@ Public Class ImportarTxt
                                     ' Jumping to 10 drops the whole line: its remaining fields are
                                     ' not checked and it is not added.
                                     GoTo 10
-                                ElseIf Array.IndexOf(ColRiga, ColRiga(K), K + 1) <> -1 Then
+                                ElseIf Array.FindIndex(ColRiga, K + 1, Function(V) Val(V) = Val(ColRiga(K))) <> -1 Then
                                     NumAlerts += 1
                                     LbAl.AppendText("Linha " & Format(NumRiga + 1, "") & " - Número duplicado: " & Format(ColRiga(K)) + vbNewLine)
                                     If Not CbEliminarLinhas.Checked Then
@@ -423,6 +427,8 @@ Public Class ImportarTxt
                 Catch ex As Exception
                     ListaColonne.Clear()
                     NomeJogo = ""
+                    InCaricamento = False
+                    AssegnaControlliFineCaricamento()
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
                 Finally
                     If SR IsNot Nothing Then SR.Close()

@@ -81,7 +81,7 @@ Public Class Inicio
     Public Sub NuovaVersione_Click(sender As Object, e As EventArgs)
         Try
             If MsgBox("Baixar e instalar uma nova atualização do aplicativo P.Lotomania no computador?", vbOKCancel + MsgBoxStyle.Information, Nothing) = MsgBoxResult.Ok Then
-                Dim credential As System.Net.NetworkCredential = New System.Net.NetworkCredential("DOWNLOAD_USER", "DOWNLOAD_PASSWORD", "www.telmetec.example")
+                Dim credential As System.Net.NetworkCredential = New System.Net.NetworkCredential(My.Settings.UtenteDownload, My.Settings.PasswordDownload, "www.telmetec.example")
                 Dim PercorsoPlotomania As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Telmetec\Plotomania"
                 If Not IO.Directory.Exists(PercorsoPlotomania) Then
                     IO.Directory.CreateDirectory(PercorsoPlotomania)

@@ -102,9 +102,8 @@ Module Module1
 
         Catch ex As System.Net.WebException
             Try
-                ' If InnerException is not a SocketException, this line throws. The inner Catch
-                ' then shows that error instead.
-                If CType(ex.InnerException, Net.Sockets.SocketException).SocketErrorCode = Net.Sockets.SocketError.AccessDenied Then
+                ' Any other cause, such as a timeout or an HTTP error, shows the web error itself.
+                If TypeOf ex.InnerException Is Net.Sockets.SocketException AndAlso CType(ex.InnerException, Net.Sockets.SocketException).SocketErrorCode = Net.Sockets.SocketError.AccessDenied Then
                     MsgBox("Mensagem de erro:" & vbNewLine & ex.Message & vbNewLine & vbNewLine & "Provavelmente um firewall está bloqueando o acesso à rede!" _
                                    , MsgBoxStyle.Critical)
                 Else

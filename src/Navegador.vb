@@ -185,7 +185,6 @@ Public Class Navegador
                 End If
 
                 InElaborazione = True
-                NUDapostaFim.Value = NUDapostaFim.Maximum
                 ' IncAposta is a zero-based index into ListaColonne, while the controls count from
                 ' 1. A start of 3 reads ListaColonne.Item(2).
                 IncAposta = NUDapostaInicio.Value - 1
@@ -325,10 +324,10 @@ Public Class Navegador
                 Dim Clas As String = Obj.ClassDataSelecionarNumero
                 Const Zero As Byte = 0
                 ' Every number of the bet must show the selected class before the bet goes to the
-                ' cart. One missing number ends this tick here.
+                ' cart. One missing number ends this tick here, and Timer1 clicks it again.
                 For I As Byte = Zero To ListaColonne.Item(IncAposta).Colonna.Length - 1
                     Num = Obj.IdNumero & Trasforma100(ListaColonne.Item(IncAposta).Colonna(I))
-                    If WebBrowser1.Document.GetElementById(Num).GetAttribute(Obj.ClassName) <> Clas Then Exit Sub
+                    If WebBrowser1.Document.GetElementById(Num).GetAttribute(Obj.ClassName) <> Clas Then Timer1.Start() : Exit Sub
                 Next
                 Dim dimScrn As HtmlElement = WebBrowser1.Document.GetElementById(Obj.DimScreen)
                 dimScreen.SetAttribute(Obj.ClassName, Obj.Hidden)

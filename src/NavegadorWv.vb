@@ -99,13 +99,13 @@ Public Class NavegadorWv
     End Sub
 
     ''' <summary>
-    ''' Keeps start &lt;= end. Example: Fim=5 (max 10) and Inicio raised to 6 gives Fim=7. Setting
-    ''' Fim fires its own handler, which then finds nothing to change.
+    ''' Keeps start &lt;= end. Example: Fim=5 (max 10) and Inicio raised to 6 gives Fim=7, and Fim
+    ''' stops at its maximum. Setting Fim fires its own handler, which then finds nothing to change.
     ''' </summary>
     Private Sub NUDapostaInicio_ValueChanged(sender As Object, e As EventArgs) Handles NUDapostaInicio.ValueChanged
         If NUDapostaInicio.Value > NUDapostaFim.Value Then
             If NUDapostaFim.Value < NUDapostaFim.Maximum Then
-                NUDapostaFim.Value = NUDapostaInicio.Value + 1
+                NUDapostaFim.Value = Math.Min(NUDapostaInicio.Value + 1, NUDapostaFim.Maximum)
             Else
                 NUDapostaInicio.Value = NUDapostaFim.Maximum
             End If
@@ -113,14 +113,15 @@ Public Class NavegadorWv
     End Sub
 
     ''' <summary>
-    ''' Example: Inicio=6 and Fim lowered to 4 gives Inicio=3. When Inicio is 1, Fim is held at 1.
+    ''' Example: Inicio=6 and Fim lowered to 4 gives Inicio=3, and Inicio stops at 1. When Inicio
+    ''' is 1, Fim is held at 1.
     ''' </summary>
     Private Sub NUDapostaFim_ValueChanged(sender As Object, e As EventArgs) Handles NUDapostaFim.ValueChanged
         If NUDapostaFim.Value < NUDapostaInicio.Value Then
             If NUDapostaInicio.Value = 1 Then
                 NUDapostaFim.Value = 1
             Else
-                NUDapostaInicio.Value = NUDapostaFim.Value - 1
+                NUDapostaInicio.Value = Math.Max(NUDapostaFim.Value - 1, NUDapostaInicio.Minimum)
             End If
         End If
     End Sub
@@ -499,7 +500,8 @@ Public Class NavegadorWv
 
 
     ''' <summary>
-    ''' Second check: the first unselected number found is clicked and the tick ends.
+    ''' Second check: the first unselected number found is clicked and the check repeats a second
+    ''' later, as it does while the overlay stays visible.
     ''' </summary>
     Private Async Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         Timer2.Stop()
@@ -511,6 +513,7 @@ Public Class NavegadorWv
 
             Dim S As String = LevaJson(Await WvLotomania.CoreWebView2.ExecuteScriptAsync("document.getElementById(" & Chr(34) & Obj.DimScreen & Chr(34) & ").getAttribute(" & Chr(34) & Obj.TagClass & Chr(34) & ");"))
             If S <> Obj.Hidden Then
+                Timer2.Start()
                 Exit Sub
             End If
 
@@ -524,7 +527,7 @@ Public Class NavegadorWv
                 Dim Ss As String = LevaJson(Await WvLotomania.CoreWebView2.ExecuteScriptAsync("document.getElementById(" & Chr(34) & Numero & Chr(34) & ").getAttribute(" & Chr(34) & Obj.TagClass & Chr(34) & ");"))
                 If Not (Ss = Obj.ClassDataSelecionarNumero) Then
                     Await WvLotomania.CoreWebView2.ExecuteScriptAsync("document.getElementById(" & Chr(34) & Numero & Chr(34) & ").click();")
-                    Timer2.Stop()
+                    Timer2.Start()
                     Exit Sub
                 End If
             Next

@@ -11,7 +11,8 @@ Public Class Resultado
     Private InElaborazione As Boolean = False
 
     Private Sub Resultado_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
+        ' While the check runs the window stays open, as Fechar is disabled then.
+        If InElaborazione Then e.Cancel = True Else Me.Dispose()
     End Sub
     Private Sub Resultado_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Text = "P.Lotomania - (Conferir resultado: " & NomeJogo & ")"
@@ -135,13 +136,15 @@ Public Class Resultado
                 For I = 0 To ListaColonne.Count - 1
                     PbResultado.Value = I
                     ' Every 100 combinations the UI is pumped so a Parar click can set Interrompi,
-                    ' and the user confirms before stopping.
+                    ' and the user confirms before stopping. A No lets the check go on until the
+                    ' next Parar.
                     If I Mod 100 = 0 Then
                         Application.DoEvents()
                         If Interrompi Then
                             If MsgBox("Parar a verificação?", vbQuestion + vbYesNo) = vbYes Then
                                 Exit For
                             End If
+                            Interrompi = False
                         End If
                     End If
                     Dim PuntiAzzeccati As Byte = 0, PuntiAzzeccatiEspelho As Byte = 0

@@ -68,4 +68,28 @@ Public Class ConferirTests
                    Assert.Equal("20", res.LabelMax.Text)
                End Sub)
     End Sub
+
+    <Fact>
+    Sub AStopAnsweredNoAndAClosedWindowLetTheCheckRunToTheEnd()
+        Ui.Run(Sub()
+                   Ui.FreshRegistry()
+                   For n = 1 To 20
+                       Risultato(n - 1) = n
+                   Next
+                   For i = 1 To 300
+                       ListaColonne.Add(Ui.Bet(Enumerable.Range(1, 50)))
+                   Next
+                   Dim res As New Resultado
+                   res.Show()
+                   Using answers = Ui.Answer(Function(f) DialogResult.No)
+                       res.BeginInvoke(Sub() Ui.Invoke(res, "ButtonConferirRisultato_Click"))
+                       res.BeginInvoke(Sub() res.Close())
+                       Ui.Invoke(res, "ButtonConferirRisultato_Click")
+                       Assert.Equal({"Parar a verificação?"}, answers.Messages)
+                   End Using
+                   Assert.False(res.IsDisposed)
+                   Assert.Equal(300, GridRows(res).Count)
+                   Assert.True(res.ButtonFechar.Enabled)
+               End Sub)
+    End Sub
 End Class

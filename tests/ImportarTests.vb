@@ -98,4 +98,41 @@ Public Class ImportarTests
                    Assert.Equal(Enumerable.Range(0, 50).Select(Function(i) CByte(i * 2 + 1)), ListaColonne(0).Colonna)
                End Sub)
     End Sub
+
+    <Fact>
+    Sub ThePreviewTakesALongerLineAndAFileGoneMissing()
+        Ui.Run(Sub()
+                   Ui.FreshRegistry()
+                   Dim path = WriteBets(BetLine(1), BetLine(2) & ";07", BetLine(3))
+                   Dim imp As New ImportarTxt
+                   imp.Show()
+                   imp.TextBoxPath.Text = path
+                   imp.Carica10records(path)
+                   imp.AssegnaListView()
+                   imp.RbPontoVirgula.Checked = True
+                   Assert.Equal(50, imp.PanelPre.Controls.Count)
+                   Assert.Equal({"01", "02", "03"}, imp.PanelPre.Controls("LP0").Text.Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries))
+
+                   IO.File.Delete(path)
+                   Using answers = Ui.Answer(Function(f) DialogResult.OK)
+                       imp.CbCabecalho.Checked = True
+                       Assert.Single(answers.Messages)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub ClosingDuringAnImportAndThenEncerrarStopIt()
+        Ui.Run(Sub()
+                   Ui.FreshRegistry()
+                   Dim imp As New ImportarTxt
+                   imp.Show()
+                   imp.BeginInvoke(Sub() imp.Close())
+                   imp.BeginInvoke(Sub() Ui.Invoke(imp, "ButtonCarica_Click"))
+                   Import(imp, WriteBets(BetLine(1), BetLine(2), BetLine(3)))
+                   Assert.Empty(ListaColonne)
+                   Assert.False(imp.IsDisposed)
+                   Assert.Equal("Importar", imp.ButtonCarica.Text)
+               End Sub)
+    End Sub
 End Class

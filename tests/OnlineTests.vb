@@ -79,4 +79,38 @@ Public Class OnlineTests
                    End Using
                End Sub)
     End Sub
+
+    <Fact>
+    Sub TheBetRangeStaysWithinTheBets()
+        Ui.Run(Sub()
+                   Ui.FreshRegistry()
+                   ListaColonne.AddRange({Bet(1), Bet(2), Bet(3)})
+                   Using server As New StandIn()
+                       Dim nav = OpenOnPage()
+                       nav.NUDapostaFim.Value = 2
+                       nav.NUDapostaInicio.Value = 3
+                       Assert.Equal({3D, 3D}, {nav.NUDapostaInicio.Value, nav.NUDapostaFim.Value})
+                       nav.NUDapostaInicio.Value = 2
+                       nav.NUDapostaFim.Value = 2
+                       nav.NUDapostaFim.Value = 1
+                       Assert.Equal({1D, 1D}, {nav.NUDapostaInicio.Value, nav.NUDapostaFim.Value})
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub ANumberFoundUnselectedAtTheSecondCheckIsClickedAndTheBetStillGoesIn()
+        Ui.Run(Sub()
+                   Ui.FreshRegistry()
+                   ListaColonne.Add(Bet(1))
+                   Using server As New StandIn(), answers = Ui.Answer(Function(f) DialogResult.OK)
+                       Dim nav = OpenOnPage()
+                       Script(nav, "entrar(); for (var n = 3; n < 100; n += 2) marcar(n);")
+                       Ui.Invoke(nav, "Timer2_Tick")
+                       Assert.True(Ui.WaitFor(Function() answers.Messages.Count > 0, 30))
+                       Assert.Equal("1 aposta salva. A número 1", answers.Messages(0))
+                       Assert.Equal("1", Script(nav, "carrinho.length"))
+                   End Using
+               End Sub)
+    End Sub
 End Class

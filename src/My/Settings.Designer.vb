@@ -92,6 +92,24 @@ Namespace My
                 Return CType(Me("PastaSetupMsi"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property UtenteDownload() As String
+            Get
+                Return CType(Me("UtenteDownload"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property PasswordDownload() As String
+            Get
+                Return CType(Me("PasswordDownload"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
