@@ -11,15 +11,21 @@ Public Class ImportarTests
     End Function
 
     ''' <summary>
-    ''' ImportarTxt as a person uses it: the file chosen in its open dialog, a delimiter, Importar.
+    ''' What ButtonAbrir does once its open dialog returns the file.
     ''' </summary>
-    Private Shared Sub Import(imp As ImportarTxt, path As String, Optional header As Boolean = False)
-        ' What ButtonAbrir does once its open dialog returns the file.
+    Private Shared Sub Open(imp As ImportarTxt, path As String)
         imp.TextBoxPath.Text = path
         imp.Carica10records(path)
         imp.AssegnaListView()
         imp.CbCabecalho.Enabled = True
         imp.ButtonCarica.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' ImportarTxt as a person uses it: the file chosen in its open dialog, a delimiter, Importar.
+    ''' </summary>
+    Private Shared Sub Import(imp As ImportarTxt, path As String, Optional header As Boolean = False)
+        Open(imp, path)
         imp.RbPontoVirgula.Checked = True
         imp.CbCabecalho.Checked = header
         imp.CbEliminarLinhas.Checked = True
@@ -106,9 +112,7 @@ Public Class ImportarTests
                    Dim path = WriteBets(BetLine(1), BetLine(2) & ";07", BetLine(3))
                    Dim imp As New ImportarTxt
                    imp.Show()
-                   imp.TextBoxPath.Text = path
-                   imp.Carica10records(path)
-                   imp.AssegnaListView()
+                   Open(imp, path)
                    imp.RbPontoVirgula.Checked = True
                    Assert.Equal(50, imp.PanelPre.Controls.Count)
                    Assert.Equal({"01", "02", "03"}, imp.PanelPre.Controls("LP0").Text.Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries))
