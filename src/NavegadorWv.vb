@@ -253,7 +253,6 @@ Public Class NavegadorWv
     ''' </summary>
     Public Async Sub Iniciar()
         Dim env As CoreWebView2Environment
-        Dim EdgeDoesNotSupportWebView2_FormattedMessage As String
         Try
             env = Await CoreWebView2Environment.CreateAsync(Nothing, Folder, Nothing)
 
@@ -266,9 +265,8 @@ Public Class NavegadorWv
             WvLotomania.Source = New Uri(Obj.Navigate, UriKind.Absolute)
 
             Controls.Add(WvLotomania)
-        Catch ex As Microsoft.Web.WebView2.Core.EdgeNotFoundException
-            EdgeDoesNotSupportWebView2_FormattedMessage = ex.Message
-            My.Forms.FormBaixarEdge.Message1 = EdgeDoesNotSupportWebView2_FormattedMessage
+        Catch ex As WebView2RuntimeNotFoundException
+            My.Forms.FormBaixarEdge.Message1 = ex.Message
             My.Forms.FormBaixarEdge.ShowDialog()
             WvLotomania.Dispose()
             Close()

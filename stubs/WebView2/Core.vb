@@ -28,21 +28,9 @@ Namespace Microsoft.Web.WebView2.Core
             Dim folders = If(browserExecutableFolder, Environment.GetEnvironmentVariable("PATH")).Split(IO.Path.PathSeparator)
             Dim exe = (From f In folders From n In {"chromium", "chromium-browser"}
                        Let p = IO.Path.Combine(f, n) Where IO.File.Exists(p) Select p).FirstOrDefault()
-            If exe Is Nothing Then Throw EngineMissing("Chromium não encontrado. Instale o pacote chromium.")
+            If exe Is Nothing Then Throw New WebView2RuntimeNotFoundException("Chromium não encontrado. Instale o pacote chromium.")
             If userDataFolder Is Nothing Then userDataFolder = IO.Path.Combine(IO.Path.GetTempPath(), "WebView2-" & Guid.NewGuid().ToString("N"))
             Return Task.FromResult(New CoreWebView2Environment(exe, userDataFolder.Replace("\"c, "/"c)))
-        End Function
-
-        ''' <summary>
-        ''' The host program's own EdgeNotFoundException where it declares one, so that its handler
-        ''' for a missing engine runs.
-        ''' </summary>
-        Private Shared Function EngineMissing(message As String) As Exception
-            For Each asm In AppDomain.CurrentDomain.GetAssemblies()
-                Dim t = asm.GetType("Microsoft.Web.WebView2.Core.EdgeNotFoundException", False)
-                If t IsNot Nothing Then Return CType(Activator.CreateInstance(t, message), Exception)
-            Next
-            Return New IO.FileNotFoundException(message)
         End Function
     End Class
 

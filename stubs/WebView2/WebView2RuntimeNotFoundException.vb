@@ -1,8 +1,10 @@
+' Stand-in, part of the WebView2 package's stand-in: the exception that CreateAsync throws when
+' no browser engine is found.
 Imports System.Runtime.Serialization
 
-Namespace Global.Microsoft.Web.WebView2.Core
+Namespace Microsoft.Web.WebView2.Core
     <Serializable>
-    Friend Class EdgeNotFoundException
+    Public Class WebView2RuntimeNotFoundException
         Inherits Exception
 
         Public Sub New()
