@@ -1,10 +1,4 @@
-Imports System.Drawing.Printing
-Imports System.Drawing
-Imports System.Windows.Forms
-Imports Microsoft.Web.WebView2.WinForms
 Partial Public Class ImprimirPapelA4
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' PosX and PosY shift the whole pattern, so the marks keep their spacing when the slip moves.
     ''' </summary>

@@ -1,7 +1,5 @@
 Imports System.Drawing.Printing
 Partial Public Class ImprimirPapelA4
-    Inherits Form
-
     ''' <summary>
     ''' PosX and PosY shift the whole mark set, so every offset below is relative to the slip's
     ''' origin.

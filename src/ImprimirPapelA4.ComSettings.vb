@@ -1,10 +1,4 @@
-Imports System.Drawing.Text
-Imports System.Drawing.Drawing2D
-
-
 Partial Public Class ImprimirPapelA4
-    Inherits System.Windows.Forms.Form
-
     Dim TestoCom!
     Dim LinhaRifTopCom!
     Dim ColunaRifSxCom!

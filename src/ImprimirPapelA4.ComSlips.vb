@@ -3,9 +3,6 @@ Option Explicit On
 Imports System.Drawing.Printing
 
 Partial Public Class ImprimirPapelA4
-    Inherits System.Windows.Forms.Form
-
-    '-----------------------------------------OK
     ''' <summary>
     ''' e is Object so the same drawing serves both PaintEventArgs and PrintPageEventArgs, and
     ''' e.Graphics is resolved at run time. The list fills the outer ring of the grid: top row 1-10,

@@ -1,6 +1,4 @@
 Partial Class ImprimirPapelA4
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents MenuP As MenuStrip
     Friend WithEvents MenuP_Imprimir As ToolStripMenuItem
     Friend WithEvents MenuP_Imprimir_Proprieta As ToolStripMenuItem

@@ -1,6 +1,4 @@
 Partial Class ImprimirPapelA4
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Draws one slip's reference marks, with every position offset by PosX and PosY so the whole
     ''' set moves together. e is late-bound: at run time it must expose a Graphics property, or the

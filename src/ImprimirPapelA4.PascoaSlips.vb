@@ -1,7 +1,6 @@
 Imports System.Drawing.Printing
 
 Partial Public Class ImprimirPapelA4
-    Inherits System.Windows.Forms.Form
 
 #Region "Volante LOTOMANIA Pascoa"
 

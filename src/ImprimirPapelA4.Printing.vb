@@ -1,9 +1,4 @@
-Imports System.Math
-Imports System.Runtime.Serialization.Formatters
-
 Partial Public Class ImprimirPapelA4
-    Inherits System.Windows.Forms.Form
-
     Private Sub ImprimirPapelA4_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Dispose()
     End Sub

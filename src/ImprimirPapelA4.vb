@@ -1,6 +1,3 @@
-Imports System.Drawing.Printing
-Imports System.Runtime.InteropServices
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class ImprimirPapelA4
   Inherits System.Windows.Forms.Form
