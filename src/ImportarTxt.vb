@@ -123,7 +123,7 @@ Public Class ImportarTxt
         Dim PosY As Single = 0
         Dim Prima As Byte = 0
         PanelPre.Controls.Clear()
-        Len = 0
+        NumCampi = 0
         Dim Sdef As String
         For X As Byte = 0 To Array10R.Length - 1
             If CbDelimConsec.Checked Then
@@ -136,7 +136,7 @@ Public Class ImportarTxt
                 Prima = 1
                 ' This count becomes the required field count for the whole import. As a Byte it
                 ' cannot hold more than 255, and a wider row raises an overflow here.
-                Len = Valori.Length
+                NumCampi = Valori.Length
                 For I = 0 To Valori.Length - 1
                     Dim Colonna As New Label
                     Colonna.Name = "LP" + Format(I, "")
@@ -160,7 +160,7 @@ Public Class ImportarTxt
                     PanelPre.Controls.Add(Colonna)
                 Next
             End If
-            For K = 0 To Math.Min(Valori.Length, Len) - 1
+            For K = 0 To Math.Min(Valori.Length, NumCampi) - 1
                 Dim LbTmp As New Label
                 ' Labels are found by the names "LP0", "LP1", and so on, given when the columns
                 ' were built from the first line, so a longer line shows only that many fields.
@@ -250,8 +250,8 @@ Public Class ImportarTxt
         AssegnaListView()
     End Sub
     ''' <summary>
-    ''' Disables the file and delimiter controls so that Len and the delimiter cannot change during
-    ''' an import.
+    ''' Disables the file and delimiter controls so that NumCampi and the delimiter cannot change
+    ''' during an import.
     ''' </summary>
     Public Sub AssegnaControlliInizioCaricamento()
         PanelControlli.Enabled = False
@@ -273,7 +273,7 @@ Public Class ImportarTxt
     ''' <summary>
     ''' Required number of fields per line; it is 0 until a preview is built.
     ''' </summary>
-    Dim Len As Byte = 0
+    Dim NumCampi As Byte = 0
     Private Sub ButtonCarica_Click(sender As Object, e As EventArgs) Handles ButtonCarica.Click
         If InCaricamento = False Then
             Dim Path As String = TextBoxPath.Text
@@ -331,11 +331,11 @@ Public Class ImportarTxt
                             Sdef = RigaLetta
                         End If
                         ColRiga = Sdef.Split(Delimit)
-                        ' Len is the field count of the first previewed row under the current
+                        ' NumCampi is the field count of the first previewed row under the current
                         ' delimiter, so every imported line must have exactly that many fields.
                         ' The preview is rebuilt whenever the delimiter or options change, keeping
-                        ' Len in step with them.
-                        If ColRiga.Length <> Len Then
+                        ' NumCampi in step with them.
+                        If ColRiga.Length <> NumCampi Then
                             NumAlerts += 1
                             LbAl.AppendText("Linha " & Format(NumRiga + 1, "") & " - " & ColRiga.Length & " números no total." + vbNewLine)
                             If Not CbEliminarLinhas.Checked Then
@@ -402,7 +402,7 @@ Public Class ImportarTxt
                                     GoTo 10
                                 End If
                             Next
-                            ListaColonne.Add(AddColonnaExeclListString(ColRiga))
+                            ListaColonne.Add(AddColonnaExcelListString(ColRiga))
                         End If
 10:                     NumRiga += 1
                         ' When UsuarioAtivo is False, only the first three file lines are read,

@@ -61,23 +61,23 @@ Partial Public Class ImprimirPapelA4
         ' left column, 92-100 the bottom row and 20-90 the right column. The marks should form a
         ' closed frame when the offsets line up with the slip.
         For I = 0 To MyNumber.Length - 1
-            Dim Rec1 As RectangleF = AssegnaRectPascoa(MyNumber(I), PosX, PosY)
-            e.Graphics.FillRectangle(Brushes.Black, Rec1)
+            Dim RectApostaNum As RectangleF = AssegnaRectPascoa(MyNumber(I), PosX, PosY)
+            e.Graphics.FillRectangle(Brushes.Black, RectApostaNum)
         Next
 
         Dim RecApostaEspelho As RectangleF = AssegnaRectApostaEspelhoPascoa(PosX, PosY)
         e.Graphics.FillRectangle(Brushes.Black, RecApostaEspelho)
 
-        Dim Scurpresinha As Single = primaColonnaPascoa + PosX
+        Dim Posizx As Single = primaColonnaPascoa + PosX
 
         If CbImprimirCabecalhoPascoa.Checked = True Then
             e.Graphics.DrawString("LOTOMANIA",
                 New Font("Arial", TestoPascoa, FontStyle.Regular, UnitaMisuraTestoPascoa(e)),
-                   Brushes.Black, Scurpresinha, CabecalhoPascoa + PosY)
+                   Brushes.Black, Posizx, CabecalhoPascoa + PosY)
         End If
 
         e.Graphics.DrawString("X - Nome fechamento", New Font("Arial", TestoPascoa, FontStyle.Regular, UnitaMisuraTestoPascoa(e)),
-                   Brushes.Black, Scurpresinha, nomeJogoPascoa + PosY)
+                   Brushes.Black, Posizx, nomeJogoPascoa + PosY)
     End Sub
 
     ''' <summary>
@@ -189,19 +189,19 @@ Partial Public Class ImprimirPapelA4
         ' K is set to 1 on every page, before any MK call in this method.
         K = 1
 
-        Dim p1, p2 As Integer
+        Dim Px0, py As Integer
 
-        Dim VoltSuPagina As Byte
+        Dim NumVolantiInFoglioPascoa As Byte
 
-        VoltSuPagina = NumVolPascoa() 'Calcolo il numero dei Volanti settato nella 
-        'variabile VoltSuPagina
-        p1 = MK(20)
-        Dim p10 As Integer = p1
-        p2 = MK(2)
+        NumVolantiInFoglioPascoa = NumVolPascoa() 'Calcolo il numero dei Volanti settato nella 
+        'variabile NumVolantiInFoglioPascoa
+        Px0 = MK(20)
+        Dim px As Integer = Px0
+        py = MK(2)
         Dim f1 As Integer = MK(2)
 
-        Dim IB1 As Byte
-        For IB1 = 1 To VoltSuPagina
+        Dim I As Byte
+        For I = 1 To NumVolantiInFoglioPascoa
             '<<<<<<<<<<<<<<<<<  ASSEGNO I NUMERICUPDOWN
             AssegnaTuttiNUDPascoa()
             ' IncApostaPascoa carries over between pages. This check stops the page early once
@@ -210,36 +210,36 @@ Partial Public Class ImprimirPapelA4
 
             Dim ColAposta() As Byte = ListaColonne(IncApostaPascoa).Colonna
 
-            Dim R1 As Rectangle = New Rectangle(p10, p2, VolanteWPascoa, VolanteHPascoa)
+            Dim RectVol As Rectangle = New Rectangle(px, py, VolanteWPascoa, VolanteHPascoa)
 
             ' The slip image is drawn first so that the black marks and the border end up on top
             ' of it.
             If CbVediVolante.Checked Then
                 Using Img As Bitmap = My.Resources.VolanteLotomaniaA4Pascoa
-                    e.Graphics.DrawImage(Img, R1)
+                    e.Graphics.DrawImage(Img, RectVol)
                 End Using
             End If
 
-            Dim Uscita As Boolean = DisegnaSistemaPascoa(e, p10, p2, ColAposta)
-            e.Graphics.DrawRectangle(ColoreBordoRiquadroPascoa, R1)
+            Dim Uscita As Boolean = DisegnaSistemaPascoa(e, px, py, ColAposta)
+            e.Graphics.DrawRectangle(ColoreBordoRiquadroPascoa, RectVol)
 
-            DisegnaRiferimentiPascoa(e, p10, p2)
+            DisegnaRiferimentiPascoa(e, px, py)
 
             If Uscita = True Then Exit For
-            ' Slips go left to right. After the 2nd and the 4th slip, x returns to p1 and y moves
+            ' Slips go left to right. After the 2nd and the 4th slip, x returns to Px0 and y moves
             ' down one slip height, giving a 2x2 grid. With three slips, the third one starts the
             ' second row on the left.
-            p10 += VolanteWPascoa
-            If IB1 = 2 Or IB1 = 4 Then
-                p10 = p1
-                p2 += VolanteHPascoa
+            px += VolanteWPascoa
+            If I = 2 Or I = 4 Then
+                px = Px0
+                py += VolanteHPascoa
             End If
             IncApostaPascoa += 1
         Next
 
         ' Printing stops when all bets are used, or when no slip fits on a page. It also stops
         ' when a page range was chosen and the counter, not yet incremented, equals ToPage.
-        If IncApostaPascoa >= ListaColonne.Count Or VoltSuPagina = 0 Or (e.PageSettings.PrinterSettings.PrintRange = Printing.PrintRange.SomePages _
+        If IncApostaPascoa >= ListaColonne.Count Or NumVolantiInFoglioPascoa = 0 Or (e.PageSettings.PrinterSettings.PrintRange = Printing.PrintRange.SomePages _
         And e.PageSettings.PrinterSettings.ToPage = NumeroPaginaPascoa) Then
             e.HasMorePages = False
         Else
@@ -254,8 +254,8 @@ Partial Public Class ImprimirPapelA4
             ByVal PosY As Integer, ByVal Col() As Byte) As Boolean
 
         For I As Byte = 0 To Col.Length - 1
-            Dim Rec1 As RectangleF = AssegnaRectPascoa(Col(I), PosX, PosY)
-            e.Graphics.FillRectangle(Brushes.Black, Rec1)
+            Dim RectApostaNum As RectangleF = AssegnaRectPascoa(Col(I), PosX, PosY)
+            e.Graphics.FillRectangle(Brushes.Black, RectApostaNum)
         Next
 
         If CbImprimirApostaEspelhoPascoa.Checked = True Then
@@ -263,12 +263,12 @@ Partial Public Class ImprimirPapelA4
             e.Graphics.FillRectangle(Brushes.Black, RecApostaEspelho)
         End If
 
-        Dim MySpace As Single = primaColonnaPascoa + PosX
+        Dim Posizx As Single = primaColonnaPascoa + PosX
 
         If CbImprimirCabecalhoPascoa.Checked = True Then
             e.Graphics.DrawString("LOTOMANIA",
                 New Font("Arial", TestoPascoa, FontStyle.Regular, UnitaMisuraTestoPascoa(e)),
-                   Brushes.Black, MySpace, CabecalhoPascoa + PosY)
+                   Brushes.Black, Posizx, CabecalhoPascoa + PosY)
         End If
 
         'SCRIVO IL NOME DEL JOGO E IL NUMERO DELLA COLONNA
@@ -283,25 +283,25 @@ Partial Public Class ImprimirPapelA4
         End If
         e.Graphics.DrawString(StrToPrint, New Font("Arial", TestoPascoa, FontStyle.Regular,
               UnitaMisuraTestoPascoa(e)),
-              Brushes.Black, MySpace, nomeJogoPascoa + PosY)
+              Brushes.Black, Posizx, nomeJogoPascoa + PosY)
     End Function
 #End Region
 #End Region
 
     'ASSEGNAZIONE DEL VOLANTE CLICCATO PER LA STAMPA
-    Private Sub RbVolantesFolhaA43A_1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RbVolantesFolhaA4Pascoa_1.CheckedChanged
+    Private Sub RbVolantesFolhaA4Pascoa_1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RbVolantesFolhaA4Pascoa_1.CheckedChanged
         If sender.Checked = True Then PbVolantePascoa.Refresh()
     End Sub
 
-    Private Sub RbVolantesFolhaA43A_2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RbVolantesFolhaA4Pascoa_2.CheckedChanged
+    Private Sub RbVolantesFolhaA4Pascoa_2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RbVolantesFolhaA4Pascoa_2.CheckedChanged
         If sender.Checked = True Then PbVolantePascoa.Refresh()
     End Sub
 
-    Private Sub RbVolantesFolhaA43A_3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RbVolantesFolhaA4Pascoa_3.CheckedChanged
+    Private Sub RbVolantesFolhaA4Pascoa_3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RbVolantesFolhaA4Pascoa_3.CheckedChanged
         If sender.Checked = True Then PbVolantePascoa.Refresh()
     End Sub
 
-    Private Sub RbVolantesFolhaA43A_4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RbVolantesFolhaA4Pascoa_4.CheckedChanged
+    Private Sub RbVolantesFolhaA4Pascoa_4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RbVolantesFolhaA4Pascoa_4.CheckedChanged
         If sender.Checked = True Then PbVolantePascoa.Refresh()
     End Sub
 

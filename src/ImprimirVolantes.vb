@@ -33,7 +33,7 @@ Public Class ImprimirVolantes
             AddHandler NUDprimaRigaOld.MouseEnter, AddressOf NUDprimaRigaOld_MouseEntra
             AddHandler NUDtraRigheOld.MouseEnter, AddressOf NUDtraRigheOld_MouseEntra
             AddHandler NUDtraColonneOld.MouseEnter, AddressOf NUDtraColonneOld_MouseEntra
-            AddHandler NUDteimosinhaOld.MouseEnter, AddressOf NUDteimosinhaOLd_MouseEntra
+            AddHandler NUDteimosinhaOld.MouseEnter, AddressOf NUDteimosinhaOld_MouseEntra
             AddHandler NUDlinhaNomeArquivo.MouseEnter, AddressOf NUDlinhaNomeArquivo_MouseEntra
             RB2ConcursosOld.Checked = True
             CBattivaTeimosinhaOld.Checked = False
@@ -487,7 +487,7 @@ Public Class ImprimirVolantes
     Private Sub PanelTeimosinhaOld_MouseMove(sender As Object, e As MouseEventArgs) Handles PanelTeimosinhaOld.MouseMove
         PbTeimosinhaOld.Visible = True
     End Sub
-    Private Sub NUDteimosinhaOLd_MouseEntra(sender As Object, e As EventArgs)
+    Private Sub NUDteimosinhaOld_MouseEntra(sender As Object, e As EventArgs)
         PbTeimosinhaOld.Visible = True
     End Sub
 

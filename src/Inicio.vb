@@ -86,12 +86,12 @@ Public Class Inicio
                 If Not IO.Directory.Exists(PercorsoPlotomania) Then
                     IO.Directory.CreateDirectory(PercorsoPlotomania)
                 End If
-                Dim PercorsoPlotomaniaFlie As String = PercorsoPlotomania & "\" & NomeFileRemoto
+                Dim PercorsoPlotomaniaFile As String = PercorsoPlotomania & "\" & NomeFileRemoto
                 Dim U As Uri = New Uri(My.Settings.PastaSetupMsi & NomeFileRemoto)
-                My.Computer.Network.DownloadFile(U, PercorsoPlotomaniaFlie, credential, True, 10000, True)
-                If System.IO.File.Exists(PercorsoPlotomaniaFlie) Then
+                My.Computer.Network.DownloadFile(U, PercorsoPlotomaniaFile, credential, True, 10000, True)
+                If System.IO.File.Exists(PercorsoPlotomaniaFile) Then
 
-                    System.Diagnostics.Process.Start(PercorsoPlotomaniaFlie)
+                    System.Diagnostics.Process.Start(PercorsoPlotomaniaFile)
                     Dispose()
                 Else
                     MsgBox("O arquivo " & NomeFileRemoto & " no caminho " & PercorsoPlotomania & ", não existe!", vbCritical)
@@ -373,8 +373,8 @@ Public Class Inicio
         If ImportarTxt.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If ListaColonne.Count <> 0 Then
                 Me.Text = "Lotomania - Imprimir volantes" & " (" & NomeJogo & ")"
-                Dim BTF As Byte = 0
-                Dim BV As Byte = 0
+                Dim NumFisse As Byte = 0
+                Dim NumDezenas As Byte = 0
 
                 ApostasCarregadas = ListaColonne.Count
                 LabelCarregadas.Text = ApostasCarregadas
@@ -387,8 +387,8 @@ Public Class Inicio
                 Next
                 For n As Integer = 0 To ListaColonne.Count - 1
                     For s As Byte = 0 To ArrayDez.Length - 1
-                        Dim N2 As Byte = s + 1
-                        If Array.IndexOf(ListaColonne(n).Colonna, N2) = -1 Then
+                        Dim Dezena As Byte = s + 1
+                        If Array.IndexOf(ListaColonne(n).Colonna, Dezena) = -1 Then
                             ArrayFisse(s) = 0
                         Else
                             ArrayDez(s) = 1
@@ -396,11 +396,11 @@ Public Class Inicio
                     Next
                 Next
                 For i As Byte = 0 To ArrayFisse.Length - 1
-                    If ArrayDez(i) = 1 Then BV = BV + 1
-                    If ArrayFisse(i) = 1 Then BTF = BTF + 1
+                    If ArrayDez(i) = 1 Then NumDezenas = NumDezenas + 1
+                    If ArrayFisse(i) = 1 Then NumFisse = NumFisse + 1
                 Next
-                LabelNumDezenas.Text = BV
-                LabelDezenasFixas.Text = BTF
+                LabelNumDezenas.Text = NumDezenas
+                LabelDezenasFixas.Text = NumFisse
                 AssegnaImageDezenas()
             End If
         Else

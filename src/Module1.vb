@@ -54,12 +54,12 @@ Module Module1
     ''' Val turns non-numeric text into 0, and CByte throws on values outside 0 to 255. Ind is a
     ''' Byte, so more than 256 fields overflow the loop.
     ''' </summary>
-    Public Function AddColonnaExeclListString(Ar() As String) As TipoColonna
+    Public Function AddColonnaExcelListString(Ar() As String) As TipoColonna
 
-        ReDim AddColonnaExeclListString.Colonna(Ar.Length - 1)
+        ReDim AddColonnaExcelListString.Colonna(Ar.Length - 1)
         Dim Ind As Byte
         For Ind = 0 To Ar.Length - 1
-            AddColonnaExeclListString.Colonna(Ind) = CByte(Val(Ar(Ind)))
+            AddColonnaExcelListString.Colonna(Ind) = CByte(Val(Ar(Ind)))
         Next
     End Function
     ''' <summary>

@@ -275,7 +275,7 @@ Public Class NavegadorWv
     End Sub
 
 
-    Private Async Sub WvLotofacil_NavigationCompleted(sender As Object, e As CoreWebView2NavigationCompletedEventArgs) Handles WvLotomania.NavigationCompleted
+    Private Async Sub WvLotomania_NavigationCompleted(sender As Object, e As CoreWebView2NavigationCompletedEventArgs) Handles WvLotomania.NavigationCompleted
 
         MenuS.Enabled = True
         ' If the alert container's ng-if matches, the page reloads, which raises this event again.
@@ -292,7 +292,7 @@ Public Class NavegadorWv
         End If
     End Sub
 
-    Private Async Sub WvLotofacil_SourceChanged(sender As Object, e As CoreWebView2SourceChangedEventArgs) Handles WvLotomania.SourceChanged
+    Private Async Sub WvLotomania_SourceChanged(sender As Object, e As CoreWebView2SourceChangedEventArgs) Handles WvLotomania.SourceChanged
         MenuS_Pratras.Enabled = WvLotomania.CanGoBack
         MenuS_PraFrente.Enabled = WvLotomania.CanGoForward
         Dim S As String = Await WvLotomania.CoreWebView2.ExecuteScriptAsync("document.getElementById(" & Chr(34) & Obj.DimScreen & Chr(34) & ").setAttribute(" & Chr(34) & Obj.TagClass & Chr(34) & "," & Chr(34) & Obj.Hidden & Chr(34) & ");")

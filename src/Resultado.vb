@@ -119,7 +119,7 @@ Public Class Resultado
             Try
                 DGVresultado.Rows.Clear()
                 Dim TotaleClassifiche(6) As Integer
-                Dim PontoMaxEspelho As Integer = 0
+                Dim PontoMax As Integer = 0
 
                 With PbResultado
                     .Minimum = 0
@@ -158,9 +158,9 @@ Public Class Resultado
                     ' The mirror bet holds the numbers the combination leaves out, so it catches
                     ' the remaining draws: 4 hits give 16 mirror hits.
                     PuntiAzzeccatiEspelho = 20 - PuntiAzzeccati
-                    PontoMaxEspelho = Math.Max(PontoMaxEspelho, PuntiAzzeccati)
+                    PontoMax = Math.Max(PontoMax, PuntiAzzeccati)
                     ' Mirror scores count toward the best score only when the box is checked.
-                    If CbApostaEspelho.Checked = True Then PontoMaxEspelho = Math.Max(PontoMaxEspelho, PuntiAzzeccatiEspelho)
+                    If CbApostaEspelho.Checked = True Then PontoMax = Math.Max(PontoMax, PuntiAzzeccatiEspelho)
                     If PuntiAzzeccati >= 15 Then
                         Dim DGVrow As New DataGridViewRow
                         DGVrow.CreateCells(DGVresultado)
@@ -218,7 +218,7 @@ Public Class Resultado
                     DGVrowX.Cells(H + 1).Value = TotaleClassifiche(H)
                 Next H
                 DGVresultado.Rows.Add(DGVrowX)
-                LabelMax.Text = PontoMaxEspelho
+                LabelMax.Text = PontoMax
                 DGVresultado.FirstDisplayedScrollingRowIndex = DGVresultado.RowCount - 1
             Catch exc As Exception
                 MsgBox(exc.Message, vbCritical)

@@ -3,7 +3,7 @@ Imports System.Web.Script.Serialization
 Public Class OnlineTests
 
     Private Shared Function Bet(first As Integer) As TipoColonna
-        Return AddColonnaExeclListString(Enumerable.Range(0, 50).Select(Function(i) CStr((first + i * 2 - 1) Mod 100 + 1)).ToArray())
+        Return AddColonnaExcelListString(Enumerable.Range(0, 50).Select(Function(i) CStr((first + i * 2 - 1) Mod 100 + 1)).ToArray())
     End Function
 
     ''' <summary>

@@ -134,7 +134,7 @@ Friend Module Ui
     End Sub
 
     Function Bet(numbers As IEnumerable(Of Integer)) As TipoColonna
-        Return AddColonnaExeclListString(numbers.Select(Function(n) CStr(n)).ToArray())
+        Return AddColonnaExcelListString(numbers.Select(Function(n) CStr(n)).ToArray())
     End Function
 
     Sub Invoke(target As Object, handler As String, Optional e As EventArgs = Nothing)
