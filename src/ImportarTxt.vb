@@ -161,7 +161,6 @@ Public Class ImportarTxt
                 Next
             End If
             For K = 0 To Math.Min(Valori.Length, NumCampi) - 1
-                Dim LbTmp As New Label
                 ' Labels are found by the names "LP0", "LP1", and so on, given when the columns
                 ' were built from the first line, so a longer line shows only that many fields.
                 Dim LbCorrente As Label = PanelPre.Controls("LP" + Format(K, ""))
@@ -225,9 +224,7 @@ Public Class ImportarTxt
     End Sub
 
     Public Function Messaggio(Lok As Integer, Lno As Integer) As DialogResult
-        Dim ris As DialogResult
-        ris = MsgBox("Combinações carregadas corretamente: " & Lok & vbNewLine & "Combinações não reconhecidas: " & Lno, MsgBoxStyle.Information)
-        Return ris
+        Return MsgBox("Combinações carregadas corretamente: " & Lok & vbNewLine & "Combinações não reconhecidas: " & Lno, MsgBoxStyle.Information)
     End Function
     ''' <summary>
     ''' Stores the file's folder in PercorsoCartellaTxt, the open dialog's start folder, and under
@@ -290,8 +287,6 @@ Public Class ImportarTxt
                     Tb1.Multiline = True
                     Tb1.Name = "Tb1"
                     PanelPre.Controls.Add(Tb1)
-                    Dim LbAl As New TextBox
-                    LbAl = PanelPre.Controls("Tb1")
                     InCaricamento = True
                     AssegnaControlliInizioCaricamento()
                     SR = New StreamReader(Path)
@@ -337,7 +332,7 @@ Public Class ImportarTxt
                         ' NumCampi in step with them.
                         If ColRiga.Length <> NumCampi Then
                             NumAlerts += 1
-                            LbAl.AppendText("Linha " & Format(NumRiga + 1, "") & " - " & ColRiga.Length & " números no total." + vbNewLine)
+                            Tb1.AppendText("Linha " & Format(NumRiga + 1, "") & " - " & ColRiga.Length & " números no total." + vbNewLine)
                             If Not CbEliminarLinhas.Checked Then
                                 SAlert = "Linha " & Format(NumRiga + 1, "") & " - " & ColRiga.Length & " números no total." + vbNewLine + vbNewLine + "Excluir a linha especificada e continuar?"
                                 If MsgBox(SAlert, MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then
@@ -358,7 +353,7 @@ Public Class ImportarTxt
                                 If ColRiga(K) = "00" Or ColRiga(K) = "0" Then ColRiga(K) = 100
                                 If IsNumeric(ColRiga(K)) = False Then
                                     NumAlerts += 1
-                                    LbAl.AppendText("Linha " & Format(NumRiga + 1, "") & " - Valor não reconhecido: " & Format(ColRiga(K)) + vbNewLine)
+                                    Tb1.AppendText("Linha " & Format(NumRiga + 1, "") & " - Valor não reconhecido: " & Format(ColRiga(K)) + vbNewLine)
                                     If Not CbEliminarLinhas.Checked Then
                                         SAlert = "Linha " & Format(NumRiga + 1, "") & " - Valor não reconhecido: " & Format(ColRiga(K)) + vbNewLine + vbNewLine + "Excluir a linha especificada e continuar?"
                                         If MsgBox(SAlert, MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then
@@ -374,7 +369,7 @@ Public Class ImportarTxt
                                     GoTo 10
                                 ElseIf Array.FindIndex(ColRiga, K + 1, Function(V) Val(V) = Val(ColRiga(K))) <> -1 Then
                                     NumAlerts += 1
-                                    LbAl.AppendText("Linha " & Format(NumRiga + 1, "") & " - Número duplicado: " & Format(ColRiga(K)) + vbNewLine)
+                                    Tb1.AppendText("Linha " & Format(NumRiga + 1, "") & " - Número duplicado: " & Format(ColRiga(K)) + vbNewLine)
                                     If Not CbEliminarLinhas.Checked Then
                                         SAlert = "Linha " & Format(NumRiga + 1, "") & " - Número duplicado: " & Format(ColRiga(K)) + vbNewLine + vbNewLine + "Excluir a linha especificada e continuar?"
                                         If MsgBox(SAlert, MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then
@@ -388,7 +383,7 @@ Public Class ImportarTxt
                                     GoTo 10
                                 ElseIf Val(ColRiga(K)) > 100 Or Val(ColRiga(K)) = 0 Then
                                     NumAlerts += 1
-                                    LbAl.AppendText("Linha " & Format(NumRiga + 1, "") & " - Valor não reconhecido: " & Format(ColRiga(K)) + vbNewLine)
+                                    Tb1.AppendText("Linha " & Format(NumRiga + 1, "") & " - Valor não reconhecido: " & Format(ColRiga(K)) + vbNewLine)
                                     If Not CbEliminarLinhas.Checked Then
                                         SAlert = "Linha " & Format(NumRiga + 1, "") & " - Valor não reconhecido: " & Format(ColRiga(K)) + vbNewLine + vbNewLine + "Excluir a linha especificada e continuar?"
                                         If MsgBox(SAlert, MsgBoxStyle.OkCancel + MsgBoxStyle.Question) = MsgBoxResult.Cancel Then
@@ -411,9 +406,9 @@ Public Class ImportarTxt
                     End While
                     Dim SText As String = ""
                     If UsuarioAtivo = False Then SText = vbNewLine & "O aplicativo P.Lotomania não foi ativado!"
-                    LbAl.AppendText("Combinações carregadas corretamente: " & ListaColonne.Count() & vbNewLine)
-                    LbAl.AppendText("Combinações não reconhecidas: " & NumAlerts & vbNewLine)
-                    LbAl.AppendText(SText)
+                    Tb1.AppendText("Combinações carregadas corretamente: " & ListaColonne.Count() & vbNewLine)
+                    Tb1.AppendText("Combinações não reconhecidas: " & NumAlerts & vbNewLine)
+                    Tb1.AppendText(SText)
                     SR.Close()
                     InCaricamento = False
                     ' Ok is enabled only when at least one bet was kept.

@@ -136,7 +136,7 @@ Partial Public Class ImprimirPapelA4
     Sub DisegnaRiquadriVolantesCom(e As Object)
 
         ' Screen previews (PaintEventArgs) get K = 1.4; any other target gets K = 1.
-        If e.GetType.FullName = "System.Windows.Forms.PaintEventArgs" Then K = 1.4 Else K = 1
+        If e.GetType.FullName = "System.Windows.Forms.PaintEventArgs" Then K = RapportoVideoStampa Else K = 1
 
         'Margine dei volanti dal bordo del foglio (colonna di partenza e riga)
 

@@ -116,8 +116,7 @@ Partial Public Class ImprimirPapelA4
         End Select
         X += PosX
         Y = R + PosY
-        Dim rectOut As New RectangleF(X, Y, MarcaDezenasWCom, MarcaDezenasHCom)
-        Return rectOut
+        Return New RectangleF(X, Y, MarcaDezenasWCom, MarcaDezenasHCom)
     End Function
     ''' <summary>
     ''' Values 2, 4 and 8 take columns 8, 9 and 10 of the teimosinhaCom row. Column 10 lies one step
@@ -135,9 +134,7 @@ Partial Public Class ImprimirPapelA4
                 R = primaColonnaCom + traColonneCom * 10
 
         End Select
-        Dim rectOut As RectangleF
-        rectOut = New RectangleF(PosX + R, PosY + teimosinhaCom, MarcaDezenasWCom, MarcaDezenasHCom)
-        Return rectOut
+        Return New RectangleF(PosX + R, PosY + teimosinhaCom, MarcaDezenasWCom, MarcaDezenasHCom)
     End Function
     ''' <summary>
     ''' Returns 0 when no option is checked, and then the slip loop does not run at all.
@@ -163,7 +160,6 @@ Partial Public Class ImprimirPapelA4
         px = MK(20.0)
         Dim Px0 As Integer = px
         py = MK(2.0)
-        Dim py0 As Integer = MK(2.0)
         '-----------------------------------------------------------------------------------
         For i As Byte = 1 To NumVolantiInFoglioCom
             ' Runs for every slip and must come before RectVol, which reads VolanteWCom and
@@ -344,7 +340,6 @@ Partial Public Class ImprimirPapelA4
         px = MK(20.0)
         Dim Px0 As Integer = px
         py = MK(2.0)
-        Dim py0 As Integer = MK(2.0)
         For i As Byte = 1 To NumVolantiInFoglioPascoa
             AssegnaTuttiNUDPascoa()
             Dim RectVol As New Rectangle(px, py, VolanteWPascoa, VolanteHPascoa)

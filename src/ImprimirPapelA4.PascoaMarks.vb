@@ -9,44 +9,44 @@ Partial Class ImprimirPapelA4
         'RETTANGOLI DI RIFERIMENTO IN ALTO
         '0 - Sinistro
         '1 - Destro
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + primaColonnaPascoa + (traColonnePascoa * 1) - SpostaMarcaPascoa, Single), PosY + LinhaRifTopPascoa, marcaRifAltoWPascoa, marcaRifAltoHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + primaColonnaPascoa + (traColonnePascoa * 1) - SpostaMarcaPascoa, PosY + LinhaRifTopPascoa, marcaRifAltoWPascoa, marcaRifAltoHPascoa)
         '2 - Sinistro
         '8 - Destro
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + primaColonnaPascoa + (traColonnePascoa * 2) - SpostaMarcaPascoa, Single), PosY + LinhaRifTopPascoa, marcaRifAltoWPascoa, marcaRifAltoHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + primaColonnaPascoa + (traColonnePascoa * 2) - SpostaMarcaPascoa, PosY + LinhaRifTopPascoa, marcaRifAltoWPascoa, marcaRifAltoHPascoa)
         '3 - Sinistro
         '6 - Destro
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + primaColonnaPascoa + (traColonnePascoa * 5) - SpostaMarcaPascoa, Single), PosY + LinhaRifTopPascoa, marcaRifAltoWPascoa, marcaRifAltoHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + primaColonnaPascoa + (traColonnePascoa * 5) - SpostaMarcaPascoa, PosY + LinhaRifTopPascoa, marcaRifAltoWPascoa, marcaRifAltoHPascoa)
         '4 - Sinistro
         '5 - Destro
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + primaColonnaPascoa + (traColonnePascoa * 6) - SpostaMarcaPascoa, Single), PosY + LinhaRifTopPascoa, marcaRifAltoWPascoa, marcaRifAltoHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + primaColonnaPascoa + (traColonnePascoa * 6) - SpostaMarcaPascoa, PosY + LinhaRifTopPascoa, marcaRifAltoWPascoa, marcaRifAltoHPascoa)
 
         'MARCHIO NERO IN ALTO COL RIFERIMENTO DI RIGA
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + LinhaRifTopPascoa, MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + LinhaRifTopPascoa, MarcaRifWPascoa, MarcaRifHPascoa)
         'MARCHIO NERO - RIFERIMENTO PRIMA RIGA
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + primaRigaPascoa, MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + primaRigaPascoa, MarcaRifWPascoa, MarcaRifHPascoa)
         '1 - 2
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + primaRigaPascoa + traRighePascoa, MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + primaRigaPascoa + traRighePascoa, MarcaRifWPascoa, MarcaRifHPascoa)
         '2 - 3
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + primaRigaPascoa + (traRighePascoa * 2), MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + primaRigaPascoa + (traRighePascoa * 2), MarcaRifWPascoa, MarcaRifHPascoa)
         '3 - 4
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + primaRigaPascoa + (traRighePascoa * 3), MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + primaRigaPascoa + (traRighePascoa * 3), MarcaRifWPascoa, MarcaRifHPascoa)
         '4 - 5
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + primaRigaPascoa + (traRighePascoa * 4), MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + primaRigaPascoa + (traRighePascoa * 4), MarcaRifWPascoa, MarcaRifHPascoa)
         '5 - 6
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + primaRigaPascoa + (traRighePascoa * 5), MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + primaRigaPascoa + (traRighePascoa * 5), MarcaRifWPascoa, MarcaRifHPascoa)
         '6 - 7
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + primaRigaPascoa + (traRighePascoa * 6), MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + primaRigaPascoa + (traRighePascoa * 6), MarcaRifWPascoa, MarcaRifHPascoa)
         '7 - 8
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + primaRigaPascoa + (traRighePascoa * 7), MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + primaRigaPascoa + (traRighePascoa * 7), MarcaRifWPascoa, MarcaRifHPascoa)
         '8 - 9
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + primaRigaPascoa + (traRighePascoa * 8), MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + primaRigaPascoa + (traRighePascoa * 8), MarcaRifWPascoa, MarcaRifHPascoa)
         '9 - 10
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + primaRigaPascoa + (traRighePascoa * 9), MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + primaRigaPascoa + (traRighePascoa * 9), MarcaRifWPascoa, MarcaRifHPascoa)
         'ULTIMA RIGA
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + surpresinhaPascoa, MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + surpresinhaPascoa, MarcaRifWPascoa, MarcaRifHPascoa)
 
         'PRIMA RIGA
-        e.Graphics.FillRectangle(Brushes.Black, CType(PosX + ColunaRifSxPascoa, Single), PosY + teimosinhaPascoa, MarcaRifWPascoa, MarcaRifHPascoa)
+        e.Graphics.FillRectangle(Brushes.Black, PosX + ColunaRifSxPascoa, PosY + teimosinhaPascoa, MarcaRifWPascoa, MarcaRifHPascoa)
 
     End Sub
 

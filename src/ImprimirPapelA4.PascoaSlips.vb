@@ -164,8 +164,6 @@ Partial Public Class ImprimirPapelA4
     ''' then the page loop draws no slip and printing ends after that page.
     ''' </summary>
     Public Function NumVolPascoa() As Byte
-        Dim V As Byte = 0
-
         If RbVolantesFolhaA4Pascoa_1.Checked = True Then
             Return 1
         End If
@@ -179,7 +177,7 @@ Partial Public Class ImprimirPapelA4
             Return 4
         End If
 
-        Return V
+        Return 0
     End Function
 #End Region
 
@@ -198,7 +196,6 @@ Partial Public Class ImprimirPapelA4
         Px0 = MK(20)
         Dim px As Integer = Px0
         py = MK(2)
-        Dim f1 As Integer = MK(2)
 
         Dim I As Byte
         For I = 1 To NumVolantiInFoglioPascoa

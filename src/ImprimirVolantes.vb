@@ -262,9 +262,8 @@ Public Class ImprimirVolantes
             PrintDialog1.AllowSomePages = True
             PrintDialog1.PrinterSettings.FromPage = 1
             PrintDialog1.PrinterSettings.MinimumPage = 1
-            Dim NumPage As Single = ListaColonne.Count
-            PrintDialog1.PrinterSettings.MaximumPage = CInt(NumPage)
-            PrintDialog1.PrinterSettings.ToPage = CInt(NumPage)
+            PrintDialog1.PrinterSettings.MaximumPage = ListaColonne.Count
+            PrintDialog1.PrinterSettings.ToPage = ListaColonne.Count
         Else
             PrintDialog1.AllowSomePages = False
         End If
@@ -395,7 +394,7 @@ Public Class ImprimirVolantes
                 If CbImprimirNumeroVolante.Checked = True Then
                     Str &= Format(NumVol, "")
                 End If
-                e.Graphics.DrawString(Str, New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Black, CType(NUDprimaColonnaOld.Value, Single), CType(NUDlinhaNomeArquivo.Value, Single))
+                e.Graphics.DrawString(Str, New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Black, NUDprimaColonnaOld.Value, NUDlinhaNomeArquivo.Value)
             End If
 
             'fine stampa volante Verp
@@ -442,7 +441,7 @@ Public Class ImprimirVolantes
         e.Graphics.DrawRectangle(Pens.Black, RectangleAe)
         e.Graphics.FillRectangle(Brushes.Black, RectangleAe)
 
-        e.Graphics.DrawString("Volante test", New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Black, CType(NUDprimaColonnaOld.Value, Single), CType(NUDlinhaNomeArquivo.Value, Single))
+        e.Graphics.DrawString("Volante test", New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Black, NUDprimaColonnaOld.Value, NUDlinhaNomeArquivo.Value)
     End Sub
     ''' <summary>
     ''' Moving over the bare tab page hides every guide picture. The panel and control handlers show
@@ -651,7 +650,7 @@ Public Class ImprimirVolantes
                 If CbImprimirNumeroVolantePascoa.Checked = True Then
                     Str &= Format(NumVol, "")
                 End If
-                e.Graphics.DrawString(Str, New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Black, CType(NUDprimaColonnaPascoa.Value, Single), CType(NUDlinhaNomeArquivoPascoa.Value, Single))
+                e.Graphics.DrawString(Str, New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Black, NUDprimaColonnaPascoa.Value, NUDlinhaNomeArquivoPascoa.Value)
             End If
 
             'fine stampa volante Verp
@@ -682,7 +681,7 @@ Public Class ImprimirVolantes
         e.Graphics.DrawRectangle(Pens.Black, RectangleAe)
         e.Graphics.FillRectangle(Brushes.Black, RectangleAe)
 
-        e.Graphics.DrawString("Volante test", New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Black, CType(NUDprimaColonnaPascoa.Value, Single), CType(NUDlinhaNomeArquivoPascoa.Value, Single))
+        e.Graphics.DrawString("Volante test", New Font("Arial", 16, FontStyle.Bold, GraphicsUnit.Pixel), Brushes.Black, NUDprimaColonnaPascoa.Value, NUDlinhaNomeArquivoPascoa.Value)
     End Sub
     Private Sub TabPagePascoa_MouseMove(sender As Object, e As MouseEventArgs) Handles TabPagePascoa.MouseMove
         PbPrimaColonnaPascoa.Visible = False

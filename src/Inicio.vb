@@ -352,8 +352,7 @@ Public Class Inicio
     End Sub
     Sub AssegnaImageDezenas()
         For I As Byte = 0 To ArrayDez.Length - 1
-            Dim Lb As New Label
-            Lb = PanelDezenas.Controls(I)
+            Dim Lb As Label = PanelDezenas.Controls(I)
             Lb.Font = New Drawing.Font(New Drawing.FontFamily("Arial"), 9, FontStyle.Bold, GraphicsUnit.Point)
             Lb.ForeColor = Color.Black
             If ArrayDez(I) = 1 Then

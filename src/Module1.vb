@@ -68,7 +68,6 @@ Module Module1
     ''' </summary>
     Public Function CalcolaCusto(N As Integer) As String
         CalcolaCusto = Format(N * CostoColonna, "0.00")
-        Dim Aux As String = "R$ " & Format(N * CostoColonna, "0.00")
     End Function
     Public Function CalcolaCostoAposta() As Single
         CalcolaCostoAposta = ValoreAposta50

@@ -282,11 +282,9 @@ Public Class Navegador
                         Timer1.Start()
                         Exit Sub
                     End If
-                    Dim Limite As Byte = ListaColonne.Item(IncAposta).Colonna.Length
                     Dim Num As String
                     Dim Clas As String = Obj.ClassDataSelecionarNumero
-                    Const Zero As Byte = 0
-                    For I As Byte = Zero To ListaColonne.Item(IncAposta).Colonna.Length - 1
+                    For I As Byte = 0 To ListaColonne.Item(IncAposta).Colonna.Length - 1
                         Num = Obj.IdNumero & Trasforma100(ListaColonne.Item(IncAposta).Colonna(I))
                         ' Only numbers not already carrying the selected class are clicked, so a
                         ' retried tick does not click a chosen number a second time.
@@ -322,10 +320,9 @@ Public Class Navegador
             If dimScreen.GetAttribute(Obj.ClassName) = Obj.Hidden Then
                 Dim Num As String
                 Dim Clas As String = Obj.ClassDataSelecionarNumero
-                Const Zero As Byte = 0
                 ' Every number of the bet must show the selected class before the bet goes to the
                 ' cart. One missing number ends this tick here, and Timer1 clicks it again.
-                For I As Byte = Zero To ListaColonne.Item(IncAposta).Colonna.Length - 1
+                For I As Byte = 0 To ListaColonne.Item(IncAposta).Colonna.Length - 1
                     Num = Obj.IdNumero & Trasforma100(ListaColonne.Item(IncAposta).Colonna(I))
                     If WebBrowser1.Document.GetElementById(Num).GetAttribute(Obj.ClassName) <> Clas Then Timer1.Start() : Exit Sub
                 Next

@@ -172,8 +172,7 @@ Public Class NavegadorWv
     Public Function LevaJson(S As String) As String
         S = Regex.Unescape(S)
         S = S.Remove(0, 1)
-        Dim S2 As String = S.Remove(S.Length - 1, 1)
-        Return S2
+        Return S.Remove(S.Length - 1, 1)
     End Function
 
 #Region "MenuNavegazione"
@@ -287,7 +286,7 @@ Public Class NavegadorWv
         Else
 
             ' setAttribute replaces the whole class list of the overlay with "hidden".
-            Dim Ss As String = Await WvLotomania.CoreWebView2.ExecuteScriptAsync("document.getElementById(" & Chr(34) & Obj.DimScreen & Chr(34) & ").setAttribute(" & Chr(34) & Obj.TagClass & Chr(34) & "," & Chr(34) & Obj.Hidden & Chr(34) & ");")
+            Await WvLotomania.CoreWebView2.ExecuteScriptAsync("document.getElementById(" & Chr(34) & Obj.DimScreen & Chr(34) & ").setAttribute(" & Chr(34) & Obj.TagClass & Chr(34) & "," & Chr(34) & Obj.Hidden & Chr(34) & ");")
 
         End If
     End Sub
@@ -295,7 +294,7 @@ Public Class NavegadorWv
     Private Async Sub WvLotomania_SourceChanged(sender As Object, e As CoreWebView2SourceChangedEventArgs) Handles WvLotomania.SourceChanged
         MenuS_Pratras.Enabled = WvLotomania.CanGoBack
         MenuS_PraFrente.Enabled = WvLotomania.CanGoForward
-        Dim S As String = Await WvLotomania.CoreWebView2.ExecuteScriptAsync("document.getElementById(" & Chr(34) & Obj.DimScreen & Chr(34) & ").setAttribute(" & Chr(34) & Obj.TagClass & Chr(34) & "," & Chr(34) & Obj.Hidden & Chr(34) & ");")
+        Await WvLotomania.CoreWebView2.ExecuteScriptAsync("document.getElementById(" & Chr(34) & Obj.DimScreen & Chr(34) & ").setAttribute(" & Chr(34) & Obj.TagClass & Chr(34) & "," & Chr(34) & Obj.Hidden & Chr(34) & ");")
 
     End Sub
 

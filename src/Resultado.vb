@@ -98,8 +98,7 @@ Public Class Resultado
     ''' </summary>
     Sub AssegnaImageResultado()
         For img As Byte = 0 To Risultato.Length - 1
-            Dim Iml As New Label
-            Iml = CType(PanelResultado.Controls(img), Label)
+            Dim Iml As Label = PanelResultado.Controls(img)
             If Risultato(img) > 0 Then
                 Iml.BackColor = Color.Tomato
             Else
