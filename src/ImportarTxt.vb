@@ -5,7 +5,7 @@ Public Class ImportarTxt
     ''' <summary>
     ''' Holds up to 8 trimmed preview lines; it is Nothing until a file is read.
     ''' </summary>
-    Dim Array10R() As String
+    Dim RigheAnteprima() As String
     Dim Col As Integer
     Public ReadOnly Property DezJogosExcel As Integer
         Get
@@ -46,7 +46,7 @@ Public Class ImportarTxt
             TextBoxPath.Text = OpenFileDialogTxt.FileName
             If File.Exists(TextBoxPath.Text) Then
                 Try
-                    Carica10records(TextBoxPath.Text)
+                    CaricaRigheAnteprima(TextBoxPath.Text)
                     AssegnaListView()
                     CbCabecalho.Enabled = True
                     ButtonCarica.Enabled = True
@@ -61,26 +61,26 @@ Public Class ImportarTxt
     Private Sub CbCabecalho_CheckedChanged(sender As Object, e As EventArgs) Handles CbCabecalho.CheckedChanged
         ' The file is read again because the header option changes which 8 lines are shown.
         Try
-            Carica10records(TextBoxPath.Text)
+            CaricaRigheAnteprima(TextBoxPath.Text)
             AssegnaListView()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
-    Public Sub Carica10records(Path As String)
+    Public Sub CaricaRigheAnteprima(Path As String)
         Dim SR As New StreamReader(Path)
         Dim K, PrimeraRiga As Integer
         Dim NumRecordAttivi As Long = 0
         K = 0
         If CbCabecalho.Checked Then PrimeraRiga = 1 Else PrimeraRiga = 0
-        Array10R = Nothing
+        RigheAnteprima = Nothing
         Dim L As String
         Dim Carica As Boolean = True
         While SR.EndOfStream = False
             L = Trim(SR.ReadLine)
             If NumRecordAttivi >= PrimeraRiga And Carica Then
-                ReDim Preserve Array10R(K)
-                Array10R(K) = L
+                ReDim Preserve RigheAnteprima(K)
+                RigheAnteprima(K) = L
                 K += 1
                 ' Only the first 8 lines after an optional header are kept for the preview.
                 ' Reading continues to the end so that NumRecord holds the total line count.
@@ -115,7 +115,7 @@ Public Class ImportarTxt
     Public Sub AssegnaListView()
         ' Radio and checkbox events can fire before any file is opened, and then there is nothing
         ' to preview.
-        If IsNothing(Array10R) Then Exit Sub
+        If IsNothing(RigheAnteprima) Then Exit Sub
         Dim Delimit As Char
         Delimit = AssegnaDelimit()
         Dim LarghezzaLabel As Single
@@ -125,11 +125,11 @@ Public Class ImportarTxt
         PanelPre.Controls.Clear()
         NumCampi = 0
         Dim Sdef As String
-        For X As Byte = 0 To Array10R.Length - 1
+        For X As Byte = 0 To RigheAnteprima.Length - 1
             If CbDelimConsec.Checked Then
-                Sdef = EliminaDelimitadoresDuplos(Array10R(X), Delimit)
+                Sdef = EliminaDelimitadoresDuplos(RigheAnteprima(X), Delimit)
             Else
-                Sdef = Array10R(X)
+                Sdef = RigheAnteprima(X)
             End If
             Dim Valori() As String = Sdef.Split(Delimit)
             If Prima = 0 Then
@@ -264,7 +264,7 @@ Public Class ImportarTxt
         PBartxt.Visible = False
     End Sub
     ''' <summary>
-    ''' Total line count of the file, header included, from the last Carica10records call.
+    ''' Total line count of the file, header included, from the last CaricaRigheAnteprima call.
     ''' </summary>
     Dim NumRecord As Long
     ''' <summary>

@@ -15,7 +15,7 @@ Public Class ImportarTests
     ''' </summary>
     Private Shared Sub Open(imp As ImportarTxt, path As String)
         imp.TextBoxPath.Text = path
-        imp.Carica10records(path)
+        imp.CaricaRigheAnteprima(path)
         imp.AssegnaListView()
         imp.CbCabecalho.Enabled = True
         imp.ButtonCarica.Enabled = True
